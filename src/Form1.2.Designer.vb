@@ -1,0 +1,63 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+#Region "Codice generato da Progettazione Windows Form "
+    Public WithEvents quattro As System.Windows.Forms.TextBox
+    Public WithEvents tre As System.Windows.Forms.TextBox
+    Public WithEvents due As System.Windows.Forms.TextBox
+    Public WithEvents uno As System.Windows.Forms.TextBox
+    Public WithEvents Text6 As System.Windows.Forms.TextBox
+    Public WithEvents Text9 As System.Windows.Forms.TextBox
+    Public WithEvents Text20 As System.Windows.Forms.TextBox
+    Public WithEvents Text19 As System.Windows.Forms.TextBox
+    Public WithEvents Text18 As System.Windows.Forms.TextBox
+    Public WithEvents Text17 As System.Windows.Forms.TextBox
+    Public WithEvents Text16 As System.Windows.Forms.TextBox
+    Public WithEvents Text15 As System.Windows.Forms.TextBox
+    Public WithEvents Text14 As System.Windows.Forms.TextBox
+    Public WithEvents Text13 As System.Windows.Forms.TextBox
+    Public WithEvents Text12 As System.Windows.Forms.TextBox
+    Public WithEvents Text11 As System.Windows.Forms.TextBox
+    Public WithEvents Text10 As System.Windows.Forms.TextBox
+    Public WithEvents Text7 As System.Windows.Forms.TextBox
+    Public WithEvents Text3 As System.Windows.Forms.TextBox
+    Public WithEvents Text2 As System.Windows.Forms.TextBox
+    Public WithEvents Text1 As System.Windows.Forms.TextBox
+    Public WithEvents sotto As System.Windows.Forms.TextBox
+    Public WithEvents sopra As System.Windows.Forms.TextBox
+    Public WithEvents _StatusBar2_Panel1 As System.Windows.Forms.ToolStripStatusLabel
+    Public WithEvents _StatusBar2_Panel2 As System.Windows.Forms.ToolStripStatusLabel
+    Public WithEvents _StatusBar2_Panel3 As System.Windows.Forms.ToolStripStatusLabel
+    Public WithEvents StatusBar2 As System.Windows.Forms.StatusStrip
+    Public WithEvents _Toolbar2_Button1_ButtonMenu1 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents _Toolbar2_Button1_ButtonMenu2 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents _Toolbar2_Button1_ButtonMenu3 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents _Toolbar2_Button1 As System.Windows.Forms.ToolStripDropDownButton
+    Public WithEvents _Toolbar2_Button2 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button3 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button4 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents _Toolbar2_Button5 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button6 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button7 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents _Toolbar2_Button8 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button9 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button10 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button11 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents _Toolbar2_Button12 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button13 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button14 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents _Toolbar2_Button15 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button16 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button17 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents _Toolbar2_Button18 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button19 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents _Toolbar2_Button20 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button21 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button22 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button23 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button24 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button25 As System.Windows.Forms.ToolStripButton
+    Public WithEvents _Toolbar2_Button26_ButtonMenu1 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents _Toolbar2_Button26_ButtonMenu2 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents _Toolbar2_Button26_ButtonMenu3 As System.Windows.Forms.ToolStripMenuItem
+#End Region
+End Class
