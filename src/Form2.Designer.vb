@@ -1061,6 +1061,10 @@
 		Me.TabStrip2.OcxState = CType(resources.GetObject("TabStrip2.OcxState"), System.Windows.Forms.AxHost.State)
 		Me.TabStrip2.Size = New System.Drawing.Size(425, 305)
 		Me.TabStrip2.TabIndex = 17
+		Me.TabStrip2.Tabs.Add("Liste")
+		Me.TabStrip2.Tabs.Add("Righe e font")
+		Me.TabStrip2.Tabs.Add("Intestazione scena")
+		Me.TabStrip2.Tabs.Add("Margini")
 		'
 		'Frame1
 		'

@@ -1,0 +1,27 @@
+' Runs each test in a working folder of its own, where the program's c:\ paths land (MONO_IOMAP),
+' and closes the program's forms afterwards.
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "jfilm-test-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly before As String = Environment.CurrentDirectory
+
+    Protected Sub New()
+        Directory.CreateDirectory(Path.Combine(Folder, "c:"))
+        Environment.CurrentDirectory = Folder
+    End Sub
+
+    Friend ReadOnly Property Forms As Jfilm30.My.MyProject.MyForms
+        Get
+            Return Jfilm30.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Environment.CurrentDirectory = before
+        Directory.Delete(Folder, True)
+    End Sub
+End Class
