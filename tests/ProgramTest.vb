@@ -19,6 +19,8 @@ Public MustInherit Class ProgramTest
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            ' Behind the licence check, disposing Form1 would ask to save or End the test run.
+            If TypeOf f Is Jfilm30.Form1 Then DirectCast(f, Jfilm30.Form1).StatusBar2.Items(4).Text = "Shareware"
             f.Dispose()
         Next
         Environment.CurrentDirectory = before

@@ -1,0 +1,49 @@
+' The Tasti rapidi window (Form6) and the registration dialog (Form3), as Form1 uses them.
+Public Class ShortcutsAndRegistration
+    Inherits ProgramTest
+
+    ' J18: Visualizza > Nascondi / Mostra la finestra Tasti rapidi.
+    <Fact>
+    Public Sub ShortcutsWindowHidesAndShowsAgain()
+        Dim main = Forms.Form1
+        main.Show()
+        Application.DoEvents()
+        main.tr.PerformClick()
+        Assert.Equal("&Mostra la finestra Tasti Rapidi", main.tr.Text)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Jfilm30.Form6)
+        main.tr.PerformClick()
+        Assert.True(Forms.Form6.Visible)
+        Assert.True(Forms.Form6.Label10.Visible)
+    End Sub
+
+    ' J2 behind the licence check: after Nuovo > Francese only the French group of Form6 shows.
+    <Fact>
+    Public Sub NewFrenchScriptShowsOnlyTheFrenchShortcuts()
+        Dim main = Forms.Form1
+        main.Show()
+        Application.DoEvents()
+        main.StatusBar2.Items(4).Text = "Jfilm 3"
+        Dialogs.Answering(Sub() main.f.PerformClick(), Dialogs.Click("No"))
+        Dim shortcuts = Forms.Form6
+        Assert.Equal("Francese", main.StatusBar2.Items(3).Text)
+        Assert.True({shortcuts.Label13, shortcuts.Label5(0), shortcuts.Label5(1), shortcuts.Label5(3)}.All(Function(l) l.Visible))
+        Assert.False({shortcuts.Label9, shortcuts.Label10, shortcuts.Label12, shortcuts.Label11(0), shortcuts.Label11(2), shortcuts.Label11(3),
+                      shortcuts.Label7, shortcuts.Label8, shortcuts.Label14, shortcuts.Label15}.Any(Function(l) l.Visible))
+    End Sub
+
+    ' J28: ? > Registrazione opens with empty fields in Shareware.
+    <Fact>
+    Public Sub RegistrationDialogOpensEmptyInShareware()
+        Dim main = Forms.Form1
+        main.Show()
+        Application.DoEvents()
+        Dim fields As String = Nothing
+        Dialogs.Answering(Sub() main.mnu402.PerformClick(),
+                          Sub(dialog)
+                              Dim registration = DirectCast(dialog, Jfilm30.Form3)
+                              fields = registration.Text2.Text & registration.Text1.Text
+                              Dialogs.Click("OK")(dialog)
+                          End Sub)
+        Assert.Equal("", fields)
+    End Sub
+End Class
