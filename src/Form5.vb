@@ -44,11 +44,11 @@ Friend Class Form5
 						' Layout 4: copy everything before the line end into the hidden box. The
 						' last line break in that copy marks where the heading line starts. With
 						' no earlier line break Find returns -1, so the selection starts at 0.
-						trovatoforse = Form1.RichTextBox1.Find(Chr(13), Trovato, RichTextBoxFinds.None)
+						trovatoforse = Form1.RichTextBox1.Find(Chr(10), Trovato, RichTextBoxFinds.None)
 						Form1.RichTextBox1.SelectionStart = 0
 						Form1.RichTextBox1.SelectionLength = trovatoforse
 						RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
-						startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+						startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
 						Form1.RichTextBox1.SelectionStart = startspace + 1
 						Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
 					End If
@@ -64,13 +64,13 @@ Friend Class Form5
 							trovatoforse = Trovato + 12
 							' The line end is searched from this heading's first separator, which
 							' the previous pass stored in startspace.
-							trovatoforse = Form1.RichTextBox1.Find(Chr(13), startspace, RichTextBoxFinds.None)
+							trovatoforse = Form1.RichTextBox1.Find(Chr(10), startspace, RichTextBoxFinds.None)
 							
 							Form1.RichTextBox1.SelectionStart = 0
 							Form1.RichTextBox1.SelectionLength = trovatoforse
 							RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
 							
-							startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+							startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
 							
 							Form1.RichTextBox1.SelectionStart = startspace + 1
 							Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
@@ -78,13 +78,13 @@ Friend Class Form5
 						If CDbl(Form1.sopra.Text) = 5 And CDbl(Form1.sotto.Text) = 6 Then
 							trovatoforse = Trovato + 12
 							'porte
-							trovatoforse = Form1.RichTextBox1.Find(Chr(13), startspace, RichTextBoxFinds.None)
+							trovatoforse = Form1.RichTextBox1.Find(Chr(10), startspace, RichTextBoxFinds.None)
 							
 							Form1.RichTextBox1.SelectionStart = 0
 							Form1.RichTextBox1.SelectionLength = trovatoforse
 							RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
 							
-							startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+							startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
 							
 							Form1.RichTextBox1.SelectionStart = startspace + 1
 							Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
@@ -524,11 +524,11 @@ err_command4_click:
                 If Form1.RichTextBox1.SelectedText = " - " Then
                     If CDbl(Form1.sopra.Text) = 4 Then
                         'al limite definire la dimensione nel rtf
-                        trovatoforse = Form1.RichTextBox1.Find(Chr(13), Trovato, RichTextBoxFinds.None)
+                        trovatoforse = Form1.RichTextBox1.Find(Chr(10), Trovato, RichTextBoxFinds.None)
                         Form1.RichTextBox1.SelectionStart = 0
                         Form1.RichTextBox1.SelectionLength = trovatoforse
                         RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
-                        startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+                        startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
                         Form1.RichTextBox1.SelectionStart = startspace + 1
                         Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
                     End If
@@ -538,21 +538,21 @@ err_command4_click:
                         'porte
                         If CDbl(Form1.sopra.Text) = 3 And CDbl(Form1.sotto.Text) = 6 Then
                             trovatoforse = Trovato + 12
-                            trovatoforse = Form1.RichTextBox1.Find(Chr(13), startspace, RichTextBoxFinds.None)
+                            trovatoforse = Form1.RichTextBox1.Find(Chr(10), startspace, RichTextBoxFinds.None)
                             Form1.RichTextBox1.SelectionStart = 0
                             Form1.RichTextBox1.SelectionLength = trovatoforse
                             RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
-                            startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+                            startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
                             Form1.RichTextBox1.SelectionStart = startspace + 1
                             Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
                         End If
                         If CDbl(Form1.sopra.Text) = 5 And CDbl(Form1.sotto.Text) = 6 Then
                             trovatoforse = Trovato + 12
-                            trovatoforse = Form1.RichTextBox1.Find(Chr(13), startspace, RichTextBoxFinds.None)
+                            trovatoforse = Form1.RichTextBox1.Find(Chr(10), startspace, RichTextBoxFinds.None)
                             Form1.RichTextBox1.SelectionStart = 0
                             Form1.RichTextBox1.SelectionLength = trovatoforse
                             RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
-                            startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+                            startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
                             Form1.RichTextBox1.SelectionStart = startspace + 1
                             Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
                         End If
@@ -737,7 +737,7 @@ err_cambansel:
         RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
         'inizio1
         'trova il cardine esatto
-        posizionecalcolata = RichTextBox1.Find(Chr(13), ricerca, RichTextBoxFinds.Reverse)
+        posizionecalcolata = RichTextBox1.Find(Chr(10), ricerca, RichTextBoxFinds.Reverse)
         ' The scratch box is emptied so it can be refilled with the scene.
         RichTextBox1.Rtf = ""
         'corpo 2
@@ -772,7 +772,7 @@ err_cambansel:
             Else
                 Form1.RichTextBox1.SelectionLength = ricerca
                 RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf 'metodo alternativo efficace
-                iniziosel = RichTextBox1.Find(Chr(13), ricerca, RichTextBoxFinds.Reverse)
+                iniziosel = RichTextBox1.Find(Chr(10), ricerca, RichTextBoxFinds.Reverse)
             End If
             Form1.Activate()
             Form1.RichTextBox1.Focus()
@@ -962,7 +962,7 @@ err_list1_mousemov:
         RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
         'inizio1
         'trova il cardine esatto
-        startspace = RichTextBox1.Find(Chr(13), ricerca, RichTextBoxFinds.Reverse)
+        startspace = RichTextBox1.Find(Chr(10), ricerca, RichTextBoxFinds.Reverse)
         RichTextBox1.Rtf = ""
         'corpo 2
         'trova il punto teorico per la selezione (per i lenr- no)
@@ -992,7 +992,7 @@ err_list1_mousemov:
                 'nel caso di ultima riga
                 Form1.RichTextBox1.SelectionLength = ricerca
                 RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
-                inizioinvers = RichTextBox1.Find(Chr(13), ricerca, RichTextBoxFinds.Reverse)
+                inizioinvers = RichTextBox1.Find(Chr(10), ricerca, RichTextBoxFinds.Reverse)
             End If
             Form1.Activate()
             Form1.RichTextBox1.Focus()
