@@ -134,9 +134,9 @@ err_Command1_click:
 			stringatrovata = List1.Text
 			trovato = Form1.RichTextBox1.Find(stringatrovata, ofset, Len(Form1.RichTextBox1.Text), RichTextBoxFinds.None)
 			If trovato <> -1 Then
-				' Collapsing the match leaves the caret at the heading start, so the assignment
-				' inserts the prefix in front of the heading. Example: the third item gets "3. ".
-				Form1.RichTextBox1.SelectionLength = 0
+				' Placing the caret at the heading start makes the assignment insert the prefix in
+				' front of the heading. Example: the third item gets "3. ".
+				Form1.RichTextBox1.Select(trovato, 0)
 				Form1.RichTextBox1.SelectedText = (I + 1) & ". "
 			End If
 			' Searching on from past this match keeps repeated identical headings matched in list
@@ -737,7 +737,7 @@ err_cambansel:
         RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
         'inizio1
         'trova il cardine esatto
-        posizionecalcolata = RichTextBox1.Find(Chr(10), ricerca, RichTextBoxFinds.Reverse)
+        posizionecalcolata = RichTextBox1.Find(Chr(10), 0, ricerca, RichTextBoxFinds.Reverse) + 1
         ' The scratch box is emptied so it can be refilled with the scene.
         RichTextBox1.Rtf = ""
         'corpo 2
@@ -772,7 +772,7 @@ err_cambansel:
             Else
                 Form1.RichTextBox1.SelectionLength = ricerca
                 RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf 'metodo alternativo efficace
-                iniziosel = RichTextBox1.Find(Chr(10), ricerca, RichTextBoxFinds.Reverse)
+                iniziosel = RichTextBox1.Find(Chr(10), 0, ricerca, RichTextBoxFinds.Reverse)
             End If
             Form1.Activate()
             Form1.RichTextBox1.Focus()
@@ -789,7 +789,7 @@ err_cambansel:
         ' When the search ran off the end, the selection is stretched toward the end of the text.
         If (mylastreturnpunto = nexcalcnext + 2) And (ricerca = -1) Then
             Form1.RichTextBox1.SelectionStart = posizionecalcolata
-            Form1.RichTextBox1.SelectionLength = Len(Form1.RichTextBox1.Text) - iniziosel - 1
+            Form1.RichTextBox1.SelectionLength = Len(Form1.RichTextBox1.Text) - posizionecalcolata - 1
         End If
         ' The selected scene is copied into the hidden box so the counts below search only this
         ' scene.
@@ -962,7 +962,7 @@ err_list1_mousemov:
         RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
         'inizio1
         'trova il cardine esatto
-        startspace = RichTextBox1.Find(Chr(10), ricerca, RichTextBoxFinds.Reverse)
+        startspace = RichTextBox1.Find(Chr(10), 0, ricerca, RichTextBoxFinds.Reverse) + 1
         RichTextBox1.Rtf = ""
         'corpo 2
         'trova il punto teorico per la selezione (per i lenr- no)
@@ -992,7 +992,7 @@ err_list1_mousemov:
                 'nel caso di ultima riga
                 Form1.RichTextBox1.SelectionLength = ricerca
                 RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
-                inizioinvers = RichTextBox1.Find(Chr(10), ricerca, RichTextBoxFinds.Reverse)
+                inizioinvers = RichTextBox1.Find(Chr(10), 0, ricerca, RichTextBoxFinds.Reverse)
             End If
             Form1.Activate()
             Form1.RichTextBox1.Focus()
@@ -1057,7 +1057,7 @@ err_list1_mousemov:
         ' When the search ran off the end, the selection is stretched toward the end of the text.
         If mylastreturnpunto = nexcalcnext + 2 And ricerca = -1 Then
             Form1.RichTextBox1.SelectionStart = startspace
-            Form1.RichTextBox1.SelectionLength = Len(Form1.RichTextBox1.Text) - inizioinvers - 1
+            Form1.RichTextBox1.SelectionLength = Len(Form1.RichTextBox1.Text) - startspace - 1
         End If
         Form1.RichTextBox1.Focus()
         Exit Sub
