@@ -786,7 +786,8 @@ err_cambansel:
             If List1.SelectedIndex = List1.Items.Count - 1 Then iniziosel = posizionecalcolata + Len(List1.SelectedItem) + 7
             Form1.RichTextBox1.SelectionLength = iniziosel - posizionecalcolata - 7
         End If
-        ' When the search ran off the end, the selection is stretched toward the end of the text.
+        ' When the search ran off the end, the selection is stretched to the end of the text, less
+        ' its last character.
         If (mylastreturnpunto = nexcalcnext + 2) And (ricerca = -1) Then
             Form1.RichTextBox1.SelectionStart = posizionecalcolata
             Form1.RichTextBox1.SelectionLength = Len(Form1.RichTextBox1.Text) - posizionecalcolata - 1
@@ -1050,11 +1051,12 @@ err_list1_mousemov:
             End While
             Form1.Activate()
             Form1.RichTextBox1.Focus()
+            'fine
+            Form1.RichTextBox1.SelectionStart = startspace
+            Form1.RichTextBox1.SelectionLength = inizioinvers - startspace - 7
         End If
-        'fine
-        Form1.RichTextBox1.SelectionStart = startspace
-        Form1.RichTextBox1.SelectionLength = inizioinvers - startspace - 7
-        ' When the search ran off the end, the selection is stretched toward the end of the text.
+        ' When the search ran off the end, the selection is stretched to the end of the text, less
+        ' its last character.
         If mylastreturnpunto = nexcalcnext + 2 And ricerca = -1 Then
             Form1.RichTextBox1.SelectionStart = startspace
             Form1.RichTextBox1.SelectionLength = Len(Form1.RichTextBox1.Text) - startspace - 1
