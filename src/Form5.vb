@@ -44,11 +44,11 @@ Friend Class Form5
 						' Layout 4: copy everything before the line end into the hidden box. The
 						' last line break in that copy marks where the heading line starts. With
 						' no earlier line break Find returns -1, so the selection starts at 0.
-						trovatoforse = Form1.RichTextBox1.Find(Chr(13), Trovato, RichTextBoxFinds.None)
+						trovatoforse = Form1.RichTextBox1.Find(Chr(10), Trovato, RichTextBoxFinds.None)
 						Form1.RichTextBox1.SelectionStart = 0
 						Form1.RichTextBox1.SelectionLength = trovatoforse
 						RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
-						startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+						startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
 						Form1.RichTextBox1.SelectionStart = startspace + 1
 						Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
 					End If
@@ -64,13 +64,13 @@ Friend Class Form5
 							trovatoforse = Trovato + 12
 							' The line end is searched from this heading's first separator, which
 							' the previous pass stored in startspace.
-							trovatoforse = Form1.RichTextBox1.Find(Chr(13), startspace, RichTextBoxFinds.None)
+							trovatoforse = Form1.RichTextBox1.Find(Chr(10), startspace, RichTextBoxFinds.None)
 							
 							Form1.RichTextBox1.SelectionStart = 0
 							Form1.RichTextBox1.SelectionLength = trovatoforse
 							RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
 							
-							startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+							startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
 							
 							Form1.RichTextBox1.SelectionStart = startspace + 1
 							Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
@@ -78,13 +78,13 @@ Friend Class Form5
 						If CDbl(Form1.sopra.Text) = 5 And CDbl(Form1.sotto.Text) = 6 Then
 							trovatoforse = Trovato + 12
 							'porte
-							trovatoforse = Form1.RichTextBox1.Find(Chr(13), startspace, RichTextBoxFinds.None)
+							trovatoforse = Form1.RichTextBox1.Find(Chr(10), startspace, RichTextBoxFinds.None)
 							
 							Form1.RichTextBox1.SelectionStart = 0
 							Form1.RichTextBox1.SelectionLength = trovatoforse
 							RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
 							
-							startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+							startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
 							
 							Form1.RichTextBox1.SelectionStart = startspace + 1
 							Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
@@ -134,9 +134,9 @@ err_Command1_click:
 			stringatrovata = List1.Text
 			trovato = Form1.RichTextBox1.Find(stringatrovata, ofset, Len(Form1.RichTextBox1.Text), RichTextBoxFinds.None)
 			If trovato <> -1 Then
-				' Collapsing the match leaves the caret at the heading start, so the assignment
-				' inserts the prefix in front of the heading. Example: the third item gets "3. ".
-				Form1.RichTextBox1.SelectionLength = 0
+				' Placing the caret at the heading start makes the assignment insert the prefix in
+				' front of the heading. Example: the third item gets "3. ".
+				Form1.RichTextBox1.Select(trovato, 0)
 				Form1.RichTextBox1.SelectedText = (I + 1) & ". "
 			End If
 			' Searching on from past this match keeps repeated identical headings matched in list
@@ -524,11 +524,11 @@ err_command4_click:
                 If Form1.RichTextBox1.SelectedText = " - " Then
                     If CDbl(Form1.sopra.Text) = 4 Then
                         'al limite definire la dimensione nel rtf
-                        trovatoforse = Form1.RichTextBox1.Find(Chr(13), Trovato, RichTextBoxFinds.None)
+                        trovatoforse = Form1.RichTextBox1.Find(Chr(10), Trovato, RichTextBoxFinds.None)
                         Form1.RichTextBox1.SelectionStart = 0
                         Form1.RichTextBox1.SelectionLength = trovatoforse
                         RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
-                        startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+                        startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
                         Form1.RichTextBox1.SelectionStart = startspace + 1
                         Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
                     End If
@@ -538,21 +538,21 @@ err_command4_click:
                         'porte
                         If CDbl(Form1.sopra.Text) = 3 And CDbl(Form1.sotto.Text) = 6 Then
                             trovatoforse = Trovato + 12
-                            trovatoforse = Form1.RichTextBox1.Find(Chr(13), startspace, RichTextBoxFinds.None)
+                            trovatoforse = Form1.RichTextBox1.Find(Chr(10), startspace, RichTextBoxFinds.None)
                             Form1.RichTextBox1.SelectionStart = 0
                             Form1.RichTextBox1.SelectionLength = trovatoforse
                             RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
-                            startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+                            startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
                             Form1.RichTextBox1.SelectionStart = startspace + 1
                             Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
                         End If
                         If CDbl(Form1.sopra.Text) = 5 And CDbl(Form1.sotto.Text) = 6 Then
                             trovatoforse = Trovato + 12
-                            trovatoforse = Form1.RichTextBox1.Find(Chr(13), startspace, RichTextBoxFinds.None)
+                            trovatoforse = Form1.RichTextBox1.Find(Chr(10), startspace, RichTextBoxFinds.None)
                             Form1.RichTextBox1.SelectionStart = 0
                             Form1.RichTextBox1.SelectionLength = trovatoforse
                             RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
-                            startspace = RichTextBox1.Find(Chr(13), RichTextBoxFinds.Reverse)
+                            startspace = RichTextBox1.Find(Chr(10), 0, trovatoforse, RichTextBoxFinds.Reverse)
                             Form1.RichTextBox1.SelectionStart = startspace + 1
                             Form1.RichTextBox1.SelectionLength = trovatoforse - startspace - 1
                         End If
@@ -737,7 +737,7 @@ err_cambansel:
         RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
         'inizio1
         'trova il cardine esatto
-        posizionecalcolata = RichTextBox1.Find(Chr(13), ricerca, RichTextBoxFinds.Reverse)
+        posizionecalcolata = RichTextBox1.Find(Chr(10), 0, ricerca, RichTextBoxFinds.Reverse) + 1
         ' The scratch box is emptied so it can be refilled with the scene.
         RichTextBox1.Rtf = ""
         'corpo 2
@@ -772,7 +772,7 @@ err_cambansel:
             Else
                 Form1.RichTextBox1.SelectionLength = ricerca
                 RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf 'metodo alternativo efficace
-                iniziosel = RichTextBox1.Find(Chr(13), ricerca, RichTextBoxFinds.Reverse)
+                iniziosel = RichTextBox1.Find(Chr(10), 0, ricerca, RichTextBoxFinds.Reverse)
             End If
             Form1.Activate()
             Form1.RichTextBox1.Focus()
@@ -786,10 +786,11 @@ err_cambansel:
             If List1.SelectedIndex = List1.Items.Count - 1 Then iniziosel = posizionecalcolata + Len(List1.SelectedItem) + 7
             Form1.RichTextBox1.SelectionLength = iniziosel - posizionecalcolata - 7
         End If
-        ' When the search ran off the end, the selection is stretched toward the end of the text.
+        ' When the search ran off the end, the selection is stretched to the end of the text, less
+        ' its last character.
         If (mylastreturnpunto = nexcalcnext + 2) And (ricerca = -1) Then
             Form1.RichTextBox1.SelectionStart = posizionecalcolata
-            Form1.RichTextBox1.SelectionLength = Len(Form1.RichTextBox1.Text) - iniziosel - 1
+            Form1.RichTextBox1.SelectionLength = Len(Form1.RichTextBox1.Text) - posizionecalcolata - 1
         End If
         ' The selected scene is copied into the hidden box so the counts below search only this
         ' scene.
@@ -962,7 +963,7 @@ err_list1_mousemov:
         RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
         'inizio1
         'trova il cardine esatto
-        startspace = RichTextBox1.Find(Chr(13), ricerca, RichTextBoxFinds.Reverse)
+        startspace = RichTextBox1.Find(Chr(10), 0, ricerca, RichTextBoxFinds.Reverse) + 1
         RichTextBox1.Rtf = ""
         'corpo 2
         'trova il punto teorico per la selezione (per i lenr- no)
@@ -992,7 +993,7 @@ err_list1_mousemov:
                 'nel caso di ultima riga
                 Form1.RichTextBox1.SelectionLength = ricerca
                 RichTextBox1.Rtf = Form1.RichTextBox1.SelectedRtf
-                inizioinvers = RichTextBox1.Find(Chr(13), ricerca, RichTextBoxFinds.Reverse)
+                inizioinvers = RichTextBox1.Find(Chr(10), 0, ricerca, RichTextBoxFinds.Reverse)
             End If
             Form1.Activate()
             Form1.RichTextBox1.Focus()
@@ -1050,14 +1051,15 @@ err_list1_mousemov:
             End While
             Form1.Activate()
             Form1.RichTextBox1.Focus()
+            'fine
+            Form1.RichTextBox1.SelectionStart = startspace
+            Form1.RichTextBox1.SelectionLength = inizioinvers - startspace - 7
         End If
-        'fine
-        Form1.RichTextBox1.SelectionStart = startspace
-        Form1.RichTextBox1.SelectionLength = inizioinvers - startspace - 7
-        ' When the search ran off the end, the selection is stretched toward the end of the text.
+        ' When the search ran off the end, the selection is stretched to the end of the text, less
+        ' its last character.
         If mylastreturnpunto = nexcalcnext + 2 And ricerca = -1 Then
             Form1.RichTextBox1.SelectionStart = startspace
-            Form1.RichTextBox1.SelectionLength = Len(Form1.RichTextBox1.Text) - inizioinvers - 1
+            Form1.RichTextBox1.SelectionLength = Len(Form1.RichTextBox1.Text) - startspace - 1
         End If
         Form1.RichTextBox1.Focus()
         Exit Sub
