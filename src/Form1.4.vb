@@ -279,8 +279,10 @@ Fine:
 		If Response <> "" Then
 			Combo2.Items.Insert(Combo2.Items.Count, UCase(Response))
 			' List1 is the list mnu102 saves, and on open both lists are filled from the file, so
-			' a new character goes into both.
+			' a new character goes into both. List2 holds its colour, read at the Combo2 index when
+			' the cue is written; the name stands in for no colour, as in Form2.
 			List1.Items.Add(UCase(Response))
+			List2.Items.Add(UCase(Response))
 			Combo2.SelectedIndex = 0
 		End If
 
@@ -358,6 +360,8 @@ Fine:
 		trova = InputBox("Trova:",  ,  , -1, -1)
 		foundpos = RichTextBox1.Find(trova, inizio, System.Windows.Forms.RichTextBoxFinds.None)
 		If foundpos <> - 1 Then
+			' Mono's Find does not select the match, so it is selected here.
+			RichTextBox1.Select(foundpos, Len(trova))
 			foundline = RichTextBox1.GetLineFromCharIndex(foundpos)
 		Else
 			MsgBox("Testo non trovato.", MsgBoxStyle.Exclamation)
@@ -394,6 +398,7 @@ Fine:
 
 		foundpos = RichTextBox1.Find(trova, foundpos + 1, System.Windows.Forms.RichTextBoxFinds.None)
 		If foundpos <> - 1 Then
+			RichTextBox1.Select(foundpos, Len(trova))
 			foundline = RichTextBox1.GetLineFromCharIndex(foundpos)
 		Else
 			MsgBox("Testo non trovato.", MsgBoxStyle.Exclamation)
@@ -426,19 +431,22 @@ Fine:
 		Dim Response As Object = InputBox("Sostituisci:", "", "", -1, -1)
 		replace = InputBox("Con:", "", "", -1, -1)
 		foundpos = 1
-		' Each pass searches from 0 again. Find selects the match, so setting SelectedText
-		' replaces it. When nothing matched at all, foundpos stays -1, which also ends the loop.
-		Do While foundpos > 0
+		' Each pass searches on from the end of the last replacement. The match is selected,
+		' so setting SelectedText replaces it. When nothing matched at all, foundpos stays -1,
+		' which also ends the loop.
+		Do While foundpos >= 0
 			foundpos = RichTextBox1.Find(Response, inizio, System.Windows.Forms.RichTextBoxFinds.None)
 			If foundpos <> -1 Then
 				foundline = RichTextBox1.GetLineFromCharIndex(foundpos)
+				RichTextBox1.Select(foundpos, Len(Response))
 				RichTextBox1.SelectedText = replace
+				inizio = foundpos + Len(replace)
 				possosititutito = 3
 			Else
 				If possosititutito = 3 Then
 					MsgBox("Sostituzione completata", MsgBoxStyle.Exclamation)
-					' Zero ends the loop once at least one replacement was made.
-					foundpos = 0
+					' -1 ends the loop once at least one replacement was made.
+					foundpos = -1
 				Else
 					MsgBox("Nessuna parola sostituita", MsgBoxStyle.Exclamation)
 				End If
@@ -507,7 +515,7 @@ Fine:
 
 		foundpos = 1
 
-		Do While foundpos > 0
+		Do While foundpos >= 0
 			' MatchCase with an uppercased name colors only upper-case occurrences.
 			foundpos = RichTextBox1.Find(i, inizio, System.Windows.Forms.RichTextBoxFinds.MatchCase)
 			' inizio moves past a match only when the same position comes back twice in a row, so
@@ -523,11 +531,12 @@ Fine:
 
 			If foundpos <> -1 Then
 				foundline = RichTextBox1.GetLineFromCharIndex(foundpos)
+				RichTextBox1.Select(foundpos, Len(i))
 				RichTextBox1.SelectionColor = ColorTranslator.FromOle(colore)
 				possosititutito = 3
 			ElseIf possosititutito = 3 Then
 				MsgBox("Sostituzione completata", MsgBoxStyle.Exclamation)
-				foundpos = 0
+				foundpos = -1
 			Else
 				MsgBox("Nessuna parola sostituita", MsgBoxStyle.Exclamation)
 			End If

@@ -329,8 +329,10 @@ errore:
                 If var2 <> "" Then
                     Combo2.Items.Insert(Combo2.Items.Count, UCase(var2))
                     ' A character goes into both Combo2 and List1, but only List1 is written
-                    ' to the file. On load both are filled from the trailer.
+                    ' to the file. On load both are filled from the trailer. List2 holds its
+                    ' colour (the name stands in for none, as in Form2).
                     List1.Items.Add(UCase(var2))
+                    List2.Items.Add(UCase(var2))
                     Combo2.SelectedIndex = 0
                 End If
                 RichTextBox1.Focus()
@@ -353,6 +355,7 @@ errore:
                 ' the line of the first match.
                 foundpos = RichTextBox1.Find(trova, inizio, RichTextBoxFinds.None)
                 If foundpos <> -1 Then
+                    RichTextBox1.Select(foundpos, Len(trova))
                     foundline = RichTextBox1.GetLineFromCharIndex(foundpos)
                 Else
                     MsgBox("Testo non trovato.", MsgBoxStyle.Exclamation)
