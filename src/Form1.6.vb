@@ -21,23 +21,6 @@ Partial Friend Class Form1
         numrigxpag = Text5.Text
         numindent = Text6.Text
 
-        'totale carattr
-
-        foundline2 = Len(RichTextBox1.Text)
-        ' trova la riga che ti interessa
-        righe = RichTextBox1.GetLineFromCharIndex(foundline2)
-
-        n2 = 0
-        ' Counts pages from the last line of the whole text, not the caret, so n2 is the total
-        ' page count. With Text5 = 50 and a last-line index of 120, n2 stops at 3 because 3 * 50 -
-        ' 1 = 149 is the first bound not below 120. This needs Text5 to hold a positive
-        ' lines-per-page value.
-        Do While righe > numrigxpag * n2 - 1
-            n2 = n2 + 1
-        Loop
-
-        StatusBar2.Items.Item(2).Text = n2
-
         ' The block at label 90 runs only when acapodue is 2. It then sets acapodue to 3, so it
         ' acts once per arming.
         If acapodue <> 2 Then GoTo 1
@@ -224,6 +207,23 @@ Partial Friend Class Form1
             RichTextBox1.SelectedText = vbLf
             var = 1
         End If
+        'totale carattr
+
+        foundline2 = Len(RichTextBox1.Text)
+        ' trova la riga che ti interessa
+        righe = RichTextBox1.GetLineFromCharIndex(foundline2)
+
+        n2 = 0
+        ' Counts pages from the last line of the whole text, not the caret, so n2 is the total
+        ' page count, taken after the line feeds the flags above insert. With Text5 = 50 and a
+        ' last-line index of 120, n2 stops at 3 because 3 * 50 - 1 = 149 is the first bound not
+        ' below 120. This needs Text5 to hold a positive lines-per-page value.
+        Do While righe > numrigxpag * n2 - 1
+            n2 = n2 + 1
+        Loop
+
+        StatusBar2.Items.Item(2).Text = n2
+
         Dim ind As Double
 
         contatore = 0
