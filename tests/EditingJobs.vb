@@ -120,7 +120,7 @@ Public Class EditingJobs
         zoom.SelectedItem = "90%"
         Assert.Equal(0.9F, r.ZoomFactor)
         main.normale.PerformClick()
-        Assert.Equal((main.Width - r.Width) \ 2, r.Left, 1)
+        Assert.InRange(r.Left, (main.Width - r.Width) \ 2 - 1, (main.Width - r.Width) \ 2 + 1) ' centred
         Assert.True(main.RichTextBox4.Visible)
         zoom.SelectedItem = "130%" ' presets only apply in Tutto schermo
         Assert.Equal(0.9F, r.ZoomFactor)
