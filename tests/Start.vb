@@ -15,5 +15,13 @@ Public Class Start
         Assert.Equal(2000, main.RichTextBox1.MaxLength)
         Assert.True(Forms.Form6.Visible)
         Assert.True(Forms.Form4.Visible)
+        ' Timer1 closes the splash after 8 s.
+        Dim shown = DateTime.Now
+        While Application.OpenForms.OfType(Of Jfilm30.Form4).Any() AndAlso DateTime.Now < shown.AddSeconds(12)
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        End While
+        Assert.Empty(Application.OpenForms.OfType(Of Jfilm30.Form4))
+        Assert.InRange((DateTime.Now - shown).TotalSeconds, 7, 12)
     End Sub
 End Class
