@@ -43,9 +43,9 @@ Friend Class Form2
 				Form1.combo3.Items.Add(GetItemString(List2, i))
 				i = i + 1
 			End While
-			' If List2 is empty, setting index 0 on the cleared combo raises. Control then jumps
-			' to errHandler, which closes the form.
-			Form1.combo3.SelectedIndex = 0
+			' Index 0 is set only if List2 refilled the combo, so an empty list does not skip the
+			' rest of the copy.
+			If List2.Items.Count > 0 Then Form1.combo3.SelectedIndex = 0
 		End If
 		i = 0
 		If List1.SelectedIndex = 2 Then
@@ -68,7 +68,7 @@ Friend Class Form2
 				Form1.List2.Items.Add(GetItemString(List3, i))
 				i = i + 1
 			End While
-			Form1.Combo2.SelectedIndex = 0
+			If List2.Items.Count > 0 Then Form1.Combo2.SelectedIndex = 0
 		End If
 		If Option4.Checked = True Then
 			' The codes 3, 4 and 5 match Option3, Option4 and Option5. Form2_Load reads the same
@@ -124,12 +124,14 @@ lbl:
 	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
 		
 		On Error GoTo lbl
-		' s is the row last selected in List2 and indexes List2 and List3 alike. For the first
-		' three categories List3 is empty, so its RemoveAt raises. Because List2's removal runs
-		' first, it still takes effect.
+		' s is the row last selected in List2 and indexes List2 and List3 alike. It is kept in sd,
+		' as removing the selected row runs List2_SelectedIndexChanged, which resets s. For the
+		' first three categories List3 is empty, so its RemoveAt raises. Because List2's removal
+		' runs first, it still takes effect.
 		If s >= 0 Then
-			List2.Items.RemoveAt(s)
-			List3.Items.RemoveAt(s)
+			sd = s
+			List2.Items.RemoveAt(sd)
+			List3.Items.RemoveAt(sd)
 		End If
 		Exit Sub
 lbl: 
@@ -294,7 +296,8 @@ lbl:
 	
 	Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click
 		On Error GoTo lbl
-		RichTextBox2.SelectionStart = Len(RichTextBox1.Text)
+		RichTextBox2.SelectionStart = 0
+		' The record goes in ahead of any loaded one, as Command7_Click reads only the first.
 		' Record layout: a line feed, the tag "margini1", then sixteen values, each followed by Þ.
 		' Changing the order here requires the same change in Command7_Click.
 		RichTextBox2.SelectedText = vbLf & "margini1" & "Þ" & Text1.Text & "Þ" & Text2.Text & "Þ" & Text3.Text & "Þ" & Text4.Text & "Þ" & Text5.Text & "Þ" & Text6.Text & "Þ" & Text7.Text & "Þ" & Text8.Text & "Þ" & Text15.Text & "Þ" & Text16.Text & "Þ" & Text11.Text & "Þ" & Text12.Text & "Þ" & Text9.Text & "Þ" & Text10.Text & "Þ" & Text13.Text & "Þ" & Text14.Text & "Þ"
