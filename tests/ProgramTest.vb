@@ -8,6 +8,9 @@ Public MustInherit Class ProgramTest
 
     Protected Sub New()
         Directory.CreateDirectory(Path.Combine(Folder, "c:"))
+        ' Mono's file dialogs reopen the last folder, else the Desktop: one of them must exist, or
+        ' the dialog stops on a message box.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         Environment.CurrentDirectory = Folder
     End Sub
 

@@ -175,12 +175,4 @@ Public Class SettingsDialog
         Dialogs.Answering(Sub() f.Command7.PerformClick(), Dialogs.PickFile(second))
         Assert.Equal(String.Join(",", Enumerable.Range(1, 16).Select(Function(i) i * 5)), Margins(f))
     End Sub
-
-    <Fact(Skip:="Mono's RichTextBox drops SelectionIndent (its setter does nothing, its getter gives 0)")>
-    Public Sub F2SetsTheActionIndentFromTheMarginField()
-        Dim m = Main()
-        m.Text1.Text = "10"
-        m.az.PerformClick()
-        Assert.Equal(CInt(Microsoft.VisualBasic.Compatibility.VB6.Support.TwipsToPixelsX(574)), m.RichTextBox1.SelectionIndent)
-    End Sub
 End Class
