@@ -27,8 +27,8 @@ Partial Friend Class Form1
 
                 RichTextBox1.Text = ""
                 RichTextBox2.Text = ""
-                RichTextBox1.SelectionIndent = VB6.PixelsToTwipsX(Val(Text11.Text) * 57.4)
-                RichTextBox1.SelectionRightIndent = VB6.PixelsToTwipsX(Val(Text12.Text) * 57.4)
+                RichTextBox1.SelectionIndent = VB6.TwipsToPixelsX(Val(Text11.Text) * 57.4)
+                RichTextBox1.SelectionRightIndent = VB6.TwipsToPixelsX(Val(Text12.Text) * 57.4)
 
                 Text6.Text = CStr(Val(Text9.Text) * 57.4)
                 france.Enabled = True
@@ -72,8 +72,8 @@ Partial Friend Class Form1
 
                 RichTextBox1.Text = ""
                 RichTextBox2.Text = ""
-                RichTextBox1.SelectionIndent = VB6.PixelsToTwipsX(Val(Text11.Text) * 57.4)
-                RichTextBox1.SelectionRightIndent = VB6.PixelsToTwipsX(Val(Text12.Text) * 57.4)
+                RichTextBox1.SelectionIndent = VB6.TwipsToPixelsX(Val(Text11.Text) * 57.4)
+                RichTextBox1.SelectionRightIndent = VB6.TwipsToPixelsX(Val(Text12.Text) * 57.4)
 
                 Text6.Text = CStr(Val(Text9.Text) * 57.4)
                 france.Enabled = True
@@ -230,10 +230,10 @@ l19:
         Text6.Text = CStr(Val(Text3.Text) * 57.4)
 
         StatusBar2.Items.Item(3).Text = "Americano"
-        RichTextBox1.SelectionIndent = VB6.PixelsToTwipsX(Val(Text1.Text) * 57.4)
+        RichTextBox1.SelectionIndent = VB6.TwipsToPixelsX(Val(Text1.Text) * 57.4)
         RichTextBox1.SelectionAlignment = VB6.AlignmentConstants.vbLeftJustify
 
-        RichTextBox1.SelectionRightIndent = VB6.PixelsToTwipsX(Val(Text2.Text) * 57.4)
+        RichTextBox1.SelectionRightIndent = VB6.TwipsToPixelsX(Val(Text2.Text) * 57.4)
         france.Enabled = False
         italiano.Enabled = False
         mnu300.Enabled = True
