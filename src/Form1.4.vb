@@ -98,8 +98,8 @@ Partial Friend Class Form1
 				j = FoundPos2
 			Loop
 			Combo1.SelectedIndex = 0
-			' The layout digit is the single character right after the last place's closing "·".
-			RichTextBox1.SelectionStart = FoundPos2 + 1
+			' The layout digit is the single character right before the "|" that follows the places.
+			RichTextBox1.SelectionStart = RichTextBox1.Find("|", FoundPos2, System.Windows.Forms.RichTextBoxFinds.None) - 1
 			RichTextBox1.SelectionLength = 1
 			' Order matters: "5" gives 5, anything else first gives 3, and then "4" overrides that
 			' with 4.
@@ -108,7 +108,7 @@ Partial Friend Class Form1
 			If RichTextBox1.SelectedText = "4" Then sopra.Text = "4"
 			foundpos = RichTextBox1.Find("¸", j, System.Windows.Forms.RichTextBoxFinds.None)
 			' The language is read as the 8 characters before "¸"; "Francese" and "Italiano" are
-			' each 8 letters long.
+			' each 8 letters long, and "Americano" shows its last 8.
 			RichTextBox1.SelectionStart = foundpos - 8
 			RichTextBox1.SelectionLength = 8
 			If RichTextBox1.SelectedText = "Francese" Then
@@ -131,7 +131,7 @@ Partial Friend Class Form1
 				f.Checked = False
 				StatusBar2.Items(3).Text = "Italiano"
 			End If
-			If RichTextBox1.SelectedText = "Americano" Then
+			If RichTextBox1.SelectedText = "mericano" Then
 				france.Enabled = False
 				italiano.Enabled = False
 				mnu300.Enabled = True
@@ -142,10 +142,10 @@ Partial Friend Class Form1
 				i.Checked = False
 			End If
 		End If
-		' This runs after every open, even a cancelled one. It removes the trailer from
-		' "Listaperso" through "¸", so only the screenplay stays in the editor; mnu102 writes the
-		' trailer back on each save.
-		foundpos = RichTextBox1.Find("Listaperso", 0, System.Windows.Forms.RichTextBoxFinds.None)
+		' This runs after every open, even a cancelled one. It removes the trailer from the line
+		' feed before "Listaperso" through "¸", so only the screenplay stays in the editor; mnu102
+		' writes the trailer back on each save.
+		foundpos = RichTextBox1.Find("Listaperso", 0, System.Windows.Forms.RichTextBoxFinds.None) - 1
 		Dim e As Single = RichTextBox1.Find("¸", System.Windows.Forms.RichTextBoxFinds.None)
 		RichTextBox1.SelectionStart = foundpos
 		RichTextBox1.SelectionLength = e - foundpos + 1
@@ -204,7 +204,7 @@ Error_mnu101_Click:
 		' The trailer sits in the text only while saving; the next lines strip it again so the
 		' editor shows what it showed before.
 		RichTextBox1.SaveFile(CommonDialog1Open.FileName, System.Windows.Forms.RichTextBoxStreamType.RichText)
-		foundpos = RichTextBox1.Find("Listaperso", 0, System.Windows.Forms.RichTextBoxFinds.None)
+		foundpos = RichTextBox1.Find("Listaperso", 0, System.Windows.Forms.RichTextBoxFinds.None) - 1
 		lStart = CSng(RichTextBox1.Find("¸", System.Windows.Forms.RichTextBoxFinds.None))
 		RichTextBox1.SelectionStart = foundpos
 		RichTextBox1.SelectionLength = lStart - foundpos + CSng(1)
@@ -217,7 +217,7 @@ Error_mnu101_Click:
 NoListaPerso:
 
 		Dim lstart2 As Single
-		foundpos = RichTextBox1.Find("Listaperso", 0, System.Windows.Forms.RichTextBoxFinds.None)
+		foundpos = RichTextBox1.Find("Listaperso", 0, System.Windows.Forms.RichTextBoxFinds.None) - 1
 		lstart2 = CSng(RichTextBox1.Find("¸", System.Windows.Forms.RichTextBoxFinds.None))
 		RichTextBox1.SelectionStart = foundpos
 

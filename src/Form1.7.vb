@@ -68,7 +68,7 @@ errore:
             Timer1.Enabled = False
         End If
         If salvauto.Checked = True And Timer1.Interval = 55000 + 10000 Then
-            RichTextBox1.SaveFile("c:\autosaveJfilm.jfi")
+            RichTextBox1.SaveFile("c:\autosaveJfilm.jfi", RichTextBoxStreamType.RichText)
             StatusBar2.Items(0).Text = "Autosaving c:\autosaveJfilm.jfi" & CommonDialog1Open.FileName
         End If
         Exit Sub
@@ -198,10 +198,9 @@ errore:
                         c2 = FoundPos2
                     End While
                     Combo1.SelectedIndex = 0
-                    ' After the location loop, FoundPos2 points at the last ·, so the next
-                    ' character is the sopra digit. "5" and "4" are kept and any other
-                    ' character gives "3".
-                    RichTextBox1.SelectionStart = FoundPos2 + 1
+                    ' The sopra digit is the character just before the "|" that follows the
+                    ' locations. "5" and "4" are kept and any other character gives "3".
+                    RichTextBox1.SelectionStart = RichTextBox1.Find("|", FoundPos2, RichTextBoxFinds.None) - 1
                     RichTextBox1.SelectionLength = 1
                     If RichTextBox1.SelectedText = "5" Then
                         sopra.Text = "5"
@@ -212,7 +211,8 @@ errore:
                         sopra.Text = "4"
                     End If
                     foundpos = RichTextBox1.Find("¸", c2, RichTextBoxFinds.None)
-                    ' The format name is read as the 8 characters that end just before ¸.
+                    ' The format name is read as the 8 characters that end just before ¸
+                    ' ("mericano" for the 9-letter "Americano").
                     RichTextBox1.SelectionStart = foundpos - 8
                     RichTextBox1.SelectionLength = 8
                     If RichTextBox1.SelectedText = "Francese" Then
@@ -235,7 +235,7 @@ errore:
                         f.Checked = False
                         StatusBar2.Items(3).Text = "Italiano"
                     End If
-                    If RichTextBox1.SelectedText = "Americano" Then
+                    If RichTextBox1.SelectedText = "mericano" Then
                         france.Enabled = False
                         italiano.Enabled = False
                         mnu300.Enabled = True
@@ -247,10 +247,10 @@ errore:
                     End If
                 End If
                 Dim s1 As Single
-                ' This runs whether or not a file was chosen. It removes from "Listaperso"
-                ' through the first "¸", length s1 - foundpos + 1, so the trailer never stays
-                ' visible in the editor.
-                foundpos = RichTextBox1.Find("Listaperso", 0, RichTextBoxFinds.None)
+                ' This runs whether or not a file was chosen. It removes from the line feed
+                ' before "Listaperso" through the first "¸", length s1 - foundpos + 1, so the
+                ' trailer never stays visible in the editor.
+                foundpos = RichTextBox1.Find("Listaperso", 0, RichTextBoxFinds.None) - 1
                 s1 = RichTextBox1.Find("¸", RichTextBoxFinds.None)
                 RichTextBox1.SelectionStart = foundpos
                 RichTextBox1.SelectionLength = s1 - foundpos + 1
@@ -290,11 +290,11 @@ errore:
                 CommonDialog1Save.Filter = "Jfilm - sceneggiatura(*.jfi)|*.jfi"
                 CommonDialog1Save.ShowDialog()
                 CommonDialog1Open.FileName = CommonDialog1Save.FileName
-                RichTextBox1.SaveFile(CommonDialog1Open.FileName)
+                RichTextBox1.SaveFile(CommonDialog1Open.FileName, RichTextBoxStreamType.RichText)
                 Dim s1 As Single
                 ' The file on disk keeps the trailer. It is cut from the editor only after
                 ' SaveFile, so the user goes on editing plain script text.
-                foundpos = RichTextBox1.Find("Listaperso", 0, RichTextBoxFinds.None)
+                foundpos = RichTextBox1.Find("Listaperso", 0, RichTextBoxFinds.None) - 1
                 s1 = RichTextBox1.Find("¸", RichTextBoxFinds.None)
                 RichTextBox1.SelectionStart = foundpos
                 RichTextBox1.SelectionLength = s1 - foundpos + 1
@@ -415,10 +415,10 @@ errore:
 errore:
         ' Any failure in a toolbar command ends up here. If a trailer was already appended or
         ' loaded, it is removed so it does not stay in the editor text.
-        foundpos = RichTextBox1.Find("Listaperso", 0, RichTextBoxFinds.None)
-        ' Trailers written by the save begin with a line feed, so "Listaperso" sits at index 1
-        ' or later. Using > 0 also skips the -1 that Find returns when nothing is found.
-        If foundpos > 0 Then
+        ' Trailers written by the save begin with a line feed, which is removed with them; the
+        ' -2 that is left when nothing is found skips the removal.
+        foundpos = RichTextBox1.Find("Listaperso", 0, RichTextBoxFinds.None) - 1
+        If foundpos >= 0 Then
             Dim s1 As Integer
             s1 = RichTextBox1.Find("¸", RichTextBoxFinds.None)
             RichTextBox1.SelectionStart = foundpos
