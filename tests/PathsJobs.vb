@@ -5,6 +5,9 @@ Public Class PathsJobs
     ' Starts the built program in a process of its own in Folder, as the README starts it, sends it
     ' keys with xdotool as a user would type them, and waits for it to end.
     Private Sub RunAndType(ByVal ParamArray keys() As String)
+        ' The test process opens the display first: Xvfb resets when its last client leaves, and
+        ' the program's End would otherwise take the display away from the tests that follow.
+        Application.DoEvents()
         Dim program As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Jfilm30.exe") & """") With {
             .WorkingDirectory = Folder, .UseShellExecute = False}
         program.EnvironmentVariables("MONO_IOMAP") = "all"
