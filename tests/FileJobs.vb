@@ -1,7 +1,6 @@
 ' J2-J6, J23: the File jobs and autosave, through Form1's menus and toolbar.
 Public Class FileJobs
     Inherits ProgramTest
-    Implements IDisposable
 
     Private ReadOnly main As Jfilm30.Form1 = Forms.Form1
     Private Const Script As String = "INT. CASA - GIORNO" & vbLf & "ANNA entra."
@@ -21,12 +20,6 @@ Public Class FileJobs
         main.RichTextBox1.MaxLength = 500000
         main.mnu102.Enabled = True : main.imp.Enabled = True : main.esporta.Enabled = True
         main.Toolbar2.Items(2).Enabled = True
-    End Sub
-
-    ' A licensed Form1 asks to save when it is disposed; Shareware does not.
-    Public Shadows Sub Dispose() Implements IDisposable.Dispose
-        main.StatusBar2.Items(4).Text = "Shareware"
-        MyBase.Dispose()
     End Sub
 
     Private Function FileIn(ByVal name As String) As String
@@ -96,7 +89,11 @@ Public Class FileJobs
         Assert.Equal("Francese", main.StatusBar2.Items(3).Text)
         Assert.True(main.f.Checked) : Assert.False(main.a.Checked)
         Assert.Equal({"Azione", "Personaggio/Dialogo", "Transizione"}, main.Combo5.Items.Cast(Of String))
-        Assert.True(Forms.Form6.Label13.Visible)
+        ' Only the French group of the Tasti rapidi window shows.
+        Dim shortcuts = Forms.Form6
+        Assert.True({shortcuts.Label13, shortcuts.Label5(0), shortcuts.Label5(1), shortcuts.Label5(3)}.All(Function(l) l.Visible))
+        Assert.False({shortcuts.Label9, shortcuts.Label10, shortcuts.Label12, shortcuts.Label11(0), shortcuts.Label11(2), shortcuts.Label11(3),
+                      shortcuts.Label7, shortcuts.Label8, shortcuts.Label14, shortcuts.Label15}.Any(Function(l) l.Visible))
     End Sub
 
     <Fact>

@@ -16,21 +16,6 @@ Public Class ShortcutsAndRegistration
         Assert.True(Forms.Form6.Label10.Visible)
     End Sub
 
-    ' J2 behind the licence check: after Nuovo > Francese only the French group of Form6 shows.
-    <Fact>
-    Public Sub NewFrenchScriptShowsOnlyTheFrenchShortcuts()
-        Dim main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
-        main.StatusBar2.Items(4).Text = "Jfilm 3"
-        Dialogs.Answering(Sub() main.f.PerformClick(), Dialogs.Click("No"))
-        Dim shortcuts = Forms.Form6
-        Assert.Equal("Francese", main.StatusBar2.Items(3).Text)
-        Assert.True({shortcuts.Label13, shortcuts.Label5(0), shortcuts.Label5(1), shortcuts.Label5(3)}.All(Function(l) l.Visible))
-        Assert.False({shortcuts.Label9, shortcuts.Label10, shortcuts.Label12, shortcuts.Label11(0), shortcuts.Label11(2), shortcuts.Label11(3),
-                      shortcuts.Label7, shortcuts.Label8, shortcuts.Label14, shortcuts.Label15}.Any(Function(l) l.Visible))
-    End Sub
-
     ' J28: ? > Registrazione opens with empty fields in Shareware.
     <Fact>
     Public Sub RegistrationDialogOpensEmptyInShareware()

@@ -83,16 +83,12 @@ Public Class WritingJobs
         main.pa.PerformClick() ' F4
         Assert.EndsWith(":(", r.Text)
         main.StatusBar2.Items(4).Text = "Jfilm 3" ' licensed: File > Nuovo > Francese / Italiano
-        Try
-            Dialogs.Answering(Sub() main.f.PerformClick(), Dialogs.Click("No"))
-            Assert.True(main.france.Enabled)
-            r.SelectedText = "DISSOLVENZA"
-            main.traf.PerformClick() ' Ctrl+F6
-            Assert.Equal(HorizontalAlignment.Right, r.SelectionAlignment)
-            Dialogs.Answering(Sub() main.i.PerformClick(), Dialogs.Click("No"))
-        Finally
-            main.StatusBar2.Items(4).Text = "Shareware" ' else closing an empty licensed script Ends the process
-        End Try
+        Dialogs.Answering(Sub() main.f.PerformClick(), Dialogs.Click("No"))
+        Assert.True(main.france.Enabled)
+        r.SelectedText = "DISSOLVENZA"
+        main.traf.PerformClick() ' Ctrl+F6
+        Assert.Equal(HorizontalAlignment.Right, r.SelectionAlignment)
+        Dialogs.Answering(Sub() main.i.PerformClick(), Dialogs.Click("No"))
         Assert.Equal({"Italiano", ""}, {main.StatusBar2.Items(3).Text, r.Text})
         r.SelectionAlignment = HorizontalAlignment.Center
         main.intscIta.PerformClick() ' Ctrl+W
