@@ -38,6 +38,27 @@ Public Class PrintPreview
         Assert.Equal(Len(main.RichTextBox1.Text), previewed.Last())
         Assert.Equal(previewed, printed.ToArray())
         Assert.All(onPrinter, Sub(printer) Assert.True(printer))
-        Assert.Equal(New PrinterSettings().PrinterName, frame.PrintDocument1.PrinterSettings.PrinterName)
+    End Sub
+
+    ' J8: File > Imposta stampante; the preview and print then use the printer set there.
+    <Fact>
+    Public Sub PrinterSetupReachesThePreview()
+        Dim main = Forms.Form1
+        main.Show()
+        Application.DoEvents()
+        Dialogs.Answering(Sub() main.impostamp.PerformClick(),
+                          Sub(dialog)
+                              dialog.Controls.OfType(Of GroupBox).SelectMany(Function(g) g.Controls.OfType(Of NumericUpDown)).First().Value = 2
+                              Dialogs.Click("OK")(dialog)
+                          End Sub)
+        main.StatusBar2.Items(4).Text = "Jfilm 3"
+        main.impopag.Enabled = True
+        Dim copies As Short
+        Dialogs.Answering(Sub() main.impopag.PerformClick(),
+                          Sub(dialog)
+                              copies = Forms.SampleFrame.PrintDocument1.PrinterSettings.Copies
+                              dialog.Close()
+                          End Sub)
+        Assert.Equal(2S, copies)
     End Sub
 End Class
