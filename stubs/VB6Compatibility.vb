@@ -8,8 +8,6 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
 
         Public Enum AlignmentConstants
             vbLeftJustify = 0
-            vbRightJustify = 1
-            vbCenter = 2
         End Enum
 
         Private dpi As SizeF = SizeF.Empty
