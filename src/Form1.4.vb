@@ -37,6 +37,7 @@ Partial Friend Class Form1
 		If CommonDialog1Open.FileName <> "" Then
 			CommonDialog1Save.FileName = CommonDialog1Open.FileName
 			Combo2.Items.Clear()
+			List2.Items.Clear()
 			combo3.Items.Clear()
 			RichTextBox1.LoadFile(CommonDialog1Open.FileName, System.Windows.Forms.RichTextBoxStreamType.RichText)
 			Me.Text = "Jfilm - sceneggiatura    " & CommonDialog1Open.FileName
@@ -66,6 +67,8 @@ Partial Friend Class Form1
 				RichTextBox1.SelectionLength = FoundPos2 - foundpos - 1
 				Combo2.Items.Insert(c, RichTextBox1.SelectedText)
 				List1.Items.Insert(c, RichTextBox1.SelectedText)
+				' List2 holds each character's colour; the name stands in for none, as in Form2.
+				List2.Items.Insert(c, RichTextBox1.SelectedText)
 
 				c = c + 1
 				' Names share their delimiters, so the next search starts on the closing mark,

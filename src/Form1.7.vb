@@ -147,6 +147,7 @@ errore:
                     RichTextBox1.LoadFile(CommonDialog1Open.FileName)
                     Me.Text = "Jfilm - sceneggiatura " & CommonDialog1Open.FileName
                     Combo2.Items.Clear()
+                    List2.Items.Clear()
                     combo3.Items.Clear()
                     Dim c2
                     Dim numsc
@@ -173,6 +174,7 @@ errore:
                         RichTextBox1.SelectionLength = FoundPos2 - foundpos - 1
                         Combo2.Items.Insert(i1, RichTextBox1.SelectedText)
                         List1.Items.Insert(i1, RichTextBox1.SelectedText)
+                        List2.Items.Insert(i1, RichTextBox1.SelectedText)
                         i1 = i1 + 1
                         c2 = FoundPos2
                     End While

@@ -2,11 +2,6 @@
 Public Class EditingJobs
     Inherits ProgramTest
 
-    ' Raises a control's own event (key or mouse), as the control does when the user acts on it.
-    Friend Shared Sub Raise(ByVal c As Object, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {e})
-    End Sub
-
     ' A mouse click on a toolbar button (PerformClick leaves the button's Pressed state false).
     Private Shared Sub ClickTool(ByVal bar As ToolStrip, ByVal index As Integer)
         Dim b = bar.Items(index).Bounds, x = b.X + b.Width \ 2, y = b.Y + b.Height \ 2

@@ -44,6 +44,12 @@ Public Class FileJobs
         Assert.Equal(Script & vbLf, main.RichTextBox1.Text)
         Assert.Equal({"ANNA", "MARCO"}, main.List1.Items.Cast(Of String))
         Assert.Equal({"ANNA", "MARCO"}, main.Combo2.Items.Cast(Of String))
+        ' An opened character's cue can be written (Enter in PERSONAGGI).
+        main.RichTextBox1.Select(main.RichTextBox1.TextLength, 0)
+        main.Combo2.SelectedItem = "MARCO"
+        Raise(main.Combo2, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Raise(main.RichTextBox1, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+        Assert.EndsWith("MARCO" & vbLf, main.RichTextBox1.Text)
         Assert.Equal({"CASA"}, main.combo3.Items.Cast(Of String))
         Assert.Equal("5", main.sopra.Text)
         Assert.Equal("Americano", main.StatusBar2.Items(3).Text)

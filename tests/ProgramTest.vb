@@ -20,6 +20,11 @@ Public MustInherit Class ProgramTest
         End Get
     End Property
 
+    ' Raises a control's own event (key or mouse), as the control does when the user acts on it.
+    Friend Shared Sub Raise(ByVal c As Object, ByVal name As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {e})
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             ' Behind the licence check, disposing Form1 would ask to save or End the test run.

@@ -26,11 +26,6 @@ Public Class SettingsDialog
         Return f
     End Function
 
-    ' Raises an event of a control as the control itself would (OnClick, OnKeyPress, OnKeyUp).
-    Private Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {e})
-    End Sub
-
     Private Function All(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(All(c)))
     End Function

@@ -14,9 +14,9 @@ Public Class WritingJobs
 
     ' A key goes down in the focused control, and comes up in whichever has the focus then.
     Private Sub Key(ByVal c As Control, ByVal ch As Char, ByVal k As Keys)
-        EditingJobs.Raise(c, "OnKeyPress", New KeyPressEventArgs(ch))
+        Raise(c, "OnKeyPress", New KeyPressEventArgs(ch))
         If k = Keys.Enter AndAlso c Is main.RichTextBox1 Then main.RichTextBox1.SelectedText = vbLf
-        EditingJobs.Raise(main.ActiveControl, "OnKeyUp", New KeyEventArgs(k))
+        Raise(main.ActiveControl, "OnKeyUp", New KeyEventArgs(k))
     End Sub
 
     Private Sub Pick(ByVal combo As ComboBox, ByVal item As String)
