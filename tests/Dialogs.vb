@@ -32,7 +32,8 @@ Public Module Dialogs
         Assert.Empty(queue)
     End Sub
 
-    Private Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
+    ' The controls of a form, and theirs, all the way down.
+    Friend Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Controls(c)))
     End Function
 

@@ -13,7 +13,7 @@ Public Class EditingJobs
     ' Types the red, green and blue values into Mono's colour dialog and clicks OK.
     Private Shared Function PickColour(ByVal colour As Color) As Action(Of Form)
         Return Sub(dialog)
-                   Dim boxes = All(dialog).OfType(Of TextBox).Skip(3).ToList() ' Hue Sat Bri | Red Green Blue
+                   Dim boxes = Dialogs.Controls(dialog).OfType(Of TextBox).Skip(3).ToList() ' Hue Sat Bri | Red Green Blue
                    For k = 0 To 2
                        Raise(boxes(k), "OnKeyPress", New KeyPressEventArgs("0"c))
                        boxes(k).Text = CStr({colour.R, colour.G, colour.B}(k))
@@ -22,20 +22,9 @@ Public Class EditingJobs
                End Sub
     End Function
 
-    Private Shared Function All(ByVal parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(All(c)))
-    End Function
-
-    Private Function Start() As Jfilm30.Form1
-        Dim main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
-        Return main
-    End Function
-
     <Fact>
     Public Sub J10_UndoAndRedoStepThroughTheEdits()
-        Dim main = Start(), r = main.RichTextBox1
+        Dim main = MainWindow(), r = main.RichTextBox1
         r.SelectedText = "uno" : r.SelectedText = " due" : r.SelectedText = " tre"
         main.AnnullaToolStripMenuItem.PerformClick()
         Assert.Equal("uno due", r.Text.TrimEnd()) ' Mono's Rtf read back ends in a line feed
@@ -49,7 +38,7 @@ Public Class EditingJobs
 
     <Fact>
     Public Sub J11_CutCopyPasteAndSelectAll()
-        Dim main = Start(), r = main.RichTextBox1
+        Dim main = MainWindow(), r = main.RichTextBox1
         r.Text = "uno due"
         r.Select(4, 3) : main.mnu702.PerformClick()
         r.Select(0, 0) : main.mnu703.PerformClick()
@@ -67,7 +56,7 @@ Public Class EditingJobs
 
     <Fact>
     Public Sub J12_FindSelectsEachMatchThenSaysNotFound()
-        Dim main = Start(), r = main.RichTextBox1, said As New List(Of String)
+        Dim main = MainWindow(), r = main.RichTextBox1, said As New List(Of String)
         r.Text = "uno due uno tre uno"
         Dialogs.Answering(Sub() main.mnu603.PerformClick(), Dialogs.Enter("uno"))
         Assert.Equal({0, 3}, {r.SelectionStart, r.SelectionLength})
@@ -85,7 +74,7 @@ Public Class EditingJobs
 
     <Fact>
     Public Sub J13_ReplaceAllReplacesEveryMatchOnce()
-        Dim main = Start(), r = main.RichTextBox1, said As New List(Of String)
+        Dim main = MainWindow(), r = main.RichTextBox1, said As New List(Of String)
         r.Text = "casa e casa, la casa"
         Dialogs.Answering(Sub() main.mnu605.PerformClick(), Dialogs.Enter("casa"), Dialogs.Enter("Casale"), Dialogs.Read(said))
         Assert.Equal("Casale e Casale, la Casale", r.Text)
@@ -95,7 +84,7 @@ Public Class EditingJobs
 
     <Fact>
     Public Sub J14_ColourEveryUpperCaseNameWithThePickedColour()
-        Dim main = Start(), r = main.RichTextBox1, said As New List(Of String)
+        Dim main = MainWindow(), r = main.RichTextBox1, said As New List(Of String)
         r.Text = "ANNA entra. Anna vede ANNA."
         Dialogs.Answering(Sub() main.mnuSoscolo.PerformClick(), Dialogs.Enter("anna"), PickColour(Color.Red), Dialogs.Read(said))
         For Each at In {0, 12, 22}
@@ -108,7 +97,7 @@ Public Class EditingJobs
 
     <Fact>
     Public Sub J15_LayoutsAndZoomInFullScreen()
-        Dim main = Start(), r = main.RichTextBox1, zoom = main.ToolStripComboBox1
+        Dim main = MainWindow(), r = main.RichTextBox1, zoom = main.ToolStripComboBox1
         Assert.True(main.sinistra.Checked) ' Tutto schermo at start
         zoom.SelectedItem = "130%"
         Assert.Equal(1.3F, r.ZoomFactor)
@@ -129,7 +118,7 @@ Public Class EditingJobs
 
     <Fact>
     Public Sub J17_NotepadShowsLoadsAndSaves()
-        Dim main = Start(), notes = main.RichTextBox4
+        Dim main = MainWindow(), notes = main.RichTextBox4
         main.bn.PerformClick()
         Assert.True(notes.Visible)
         Dim load = Path.Combine(Folder, "in.txt"), save = Path.Combine(Folder, "out.txt")
@@ -145,7 +134,7 @@ Public Class EditingJobs
 
     <Fact>
     Public Sub J29_FormatToolbarAndColourMenu()
-        Dim main = Start(), r = main.RichTextBox1, bar = main.Toolbar2
+        Dim main = MainWindow(), r = main.RichTextBox1, bar = main.Toolbar2
         r.Text = "uno due"
         r.Select(4, 3)
         ClickTool(bar, 23) : ClickTool(bar, 24) : ClickTool(bar, 25)

@@ -2,17 +2,8 @@
 Public Class FileJobs
     Inherits ProgramTest
 
-    Private ReadOnly main As Jfilm30.Form1 = Forms.Form1
+    Private ReadOnly main As Jfilm30.Form1 = MainWindow()
     Private Const Script As String = "INT. CASA - GIORNO" & vbLf & "ANNA entra."
-
-    Public Sub New()
-        main.Show()
-        Application.DoEvents()
-        ' Mono's file dialogs otherwise start in their last folder (~/.mono) or ~/Desktop, and
-        ' when that is missing they show one more message box.
-        main.CommonDialog1Open.InitialDirectory = Folder
-        main.CommonDialog1Save.InitialDirectory = Folder
-    End Sub
 
     ' Behind the licence check, with what Form1_Load enables for a licence.
     Private Sub Licensed()

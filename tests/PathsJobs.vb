@@ -45,9 +45,7 @@ Public Class PathsJobs
     Public Sub J9_EsciStoresTheLayoutAndEndsTheProgram()
         RunAndType("ctrl+q")
         Assert.Equal("Tuttoschermosetscreen", Setjf())
-        Dim main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
+        Dim main = MainWindow()
         Assert.True(main.sinistra.Checked)
         Assert.False(main.bestfit.Checked)
     End Sub
@@ -56,9 +54,7 @@ Public Class PathsJobs
     Public Sub J15_StandardLayoutIsRestoredAtTheNextStart()
         RunAndType("alt+v", "s", "ctrl+q") ' Visualizza > Standard, Esci
         Assert.Equal("Standardsetscreen", Setjf())
-        Dim main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
+        Dim main = MainWindow()
         Assert.True(main.bestfit.Checked)
         Assert.False(main.sinistra.Checked)
     End Sub
@@ -75,9 +71,7 @@ Public Class PathsJobs
     <Fact>
     Public Sub J24_ThesaurusFindsTheWordOrItsStem()
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "c:", "snnm.tjf"), Path.Combine(Folder, "c:", "snnm.tjf"))
-        Dim main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
+        Dim main = MainWindow()
         Assert.Equal({"casa , dimora , abitazione"}, Synonyms(main, "dimora", 1).Select(Function(m) m.Trim()))
         Dim stem = Synonyms(main, "oceani", 2)
         Assert.StartsWith("La parola evidenziata per intero non è stata trovata.", stem(0))
@@ -92,9 +86,7 @@ Public Class PathsJobs
         Dim viewer = Environment.GetEnvironmentVariable("MONO_HELP_VIEWER")
         Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", "winhlp32")
         Try
-            Dim main = Forms.Form1
-            main.Show()
-            Application.DoEvents()
+            Dim main = MainWindow()
             Dim messages As New List(Of String)
             Dialogs.Answering(Sub() main.mnu401.PerformClick(), Dialogs.Read(messages))
             Assert.Contains("winhlp32", messages(0))

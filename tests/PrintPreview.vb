@@ -7,9 +7,7 @@ Public Class PrintPreview
     ' J7 is licensed: the test begins behind the check, as Form1_Load enables it with a licence.
     <Fact>
     Public Sub LongScriptPreviewsOnItsPagesAndPrintsTheSame()
-        Dim main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
+        Dim main = MainWindow()
         main.StatusBar2.Items(4).Text = "Jfilm 3"
         main.impopag.Enabled = True
         main.RichTextBox1.MaxLength = 500000
@@ -43,9 +41,7 @@ Public Class PrintPreview
     ' J8: File > Imposta stampante; the preview and print then use the printer set there.
     <Fact>
     Public Sub PrinterSetupReachesThePreview()
-        Dim main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
+        Dim main = MainWindow()
         Dialogs.Answering(Sub() main.impostamp.PerformClick(),
                           Sub(dialog)
                               dialog.Controls.OfType(Of GroupBox).SelectMany(Function(g) g.Controls.OfType(Of NumericUpDown)).First().Value = 2

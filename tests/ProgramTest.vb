@@ -20,6 +20,14 @@ Public MustInherit Class ProgramTest
         End Get
     End Property
 
+    ' Form1 as the program makes it (My.Forms), shown so that Form1_Load runs.
+    Friend Function MainWindow() As Jfilm30.Form1
+        Dim main = Forms.Form1
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
     ' Raises a control's own event (key or mouse), as the control does when the user acts on it.
     Friend Shared Sub Raise(ByVal c As Object, ByVal name As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {e})

@@ -29,9 +29,7 @@ Public Class ScenesWindow
     ' Form1 with a heading layout (as Form2's options 3/4/5 set it) and three scenes with dialogue:
     ' heading from Combo1 + combo3 + Combo4, action, then cues from Combo2 with their lines.
     Private Function Script(ByVal layout As Integer) As String()
-        main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
+        main = MainWindow()
         main.sopra.Text = layout
         For Each c In {"ANNA", "BRUNO"} : main.Combo2.Items.Add(c) : main.List1.Items.Add(c) : main.List2.Items.Add("nero") : Next
         Dim lines = {({0, 1}), ({0}), ({1, 0, 1})}

@@ -7,10 +7,7 @@ Public Class SettingsDialog
     Private Function Main() As Jfilm30.Form1
         ' A Form2 closed by an earlier test is hidden, not closed, and kept by My.Forms.
         Forms.Form2 = Nothing
-        Dim f = Forms.Form1
-        f.Show()
-        Application.DoEvents()
-        Return f
+        Return MainWindow()
     End Function
 
     ' Form2 as F9 makes it; answer works it while it is open and must close it.
@@ -24,10 +21,6 @@ Public Class SettingsDialog
         f.Show()
         Application.DoEvents()
         Return f
-    End Function
-
-    Private Function All(ByVal parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(All(c)))
     End Function
 
     Private Function Items(ByVal list As Object) As String
@@ -136,7 +129,7 @@ Public Class SettingsDialog
         f.TabStrip2.SelectedIndex = 1
         Dialogs.Answering(Sub() f.Command4.PerformClick(),
                           Sub(d)
-                              Dim sizes = All(d).OfType(Of ListBox).First(Function(l) l.Text = "12")
+                              Dim sizes = Dialogs.Controls(d).OfType(Of ListBox).First(Function(l) l.Text = "12")
                               sizes.SelectedIndex = sizes.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToList().IndexOf("20")
                               Dialogs.Click("OK")(d)
                           End Sub)
@@ -151,9 +144,6 @@ Public Class SettingsDialog
         Dim f = Settings()
         f.List2.SelectedIndex = 4
         f.TabStrip2.SelectedIndex = 3
-        ' Mono's file dialogs otherwise open in the last folder of any earlier run, which may be gone.
-        m.CommonDialog1Open.InitialDirectory = Folder
-        m.CommonDialog1Save.InitialDirectory = Folder
         Dim first = Path.Combine(Folder, "uno.rtf"), second = Path.Combine(Folder, "due.rtf")
         SetMargins(f, 3)
         Dialogs.Answering(Sub() f.Command8.PerformClick(), Dialogs.PickFile(first))

@@ -5,9 +5,7 @@ Public Class ShortcutsAndRegistration
     ' J18: Visualizza > Nascondi / Mostra la finestra Tasti rapidi.
     <Fact>
     Public Sub ShortcutsWindowHidesAndShowsAgain()
-        Dim main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
+        Dim main = MainWindow()
         main.tr.PerformClick()
         Assert.Equal("&Mostra la finestra Tasti Rapidi", main.tr.Text)
         Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Jfilm30.Form6)
@@ -19,9 +17,7 @@ Public Class ShortcutsAndRegistration
     ' J28: ? > Registrazione opens with empty fields in Shareware.
     <Fact>
     Public Sub RegistrationDialogOpensEmptyInShareware()
-        Dim main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
+        Dim main = MainWindow()
         Dim fields As String = Nothing
         Dialogs.Answering(Sub() main.mnu402.PerformClick(),
                           Sub(dialog)

@@ -6,9 +6,7 @@ Public Class Start
 
     <Fact>
     Public Sub MainWindowOpensInSharewareModeWithTheShortcutsWindow()
-        Dim main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
+        Dim main = MainWindow()
         Assert.Equal("Shareware", main.StatusBar2.Items(4).Text)
         Assert.Equal("Americano", main.StatusBar2.Items(3).Text)
         Assert.False(main.mnu102.Enabled)

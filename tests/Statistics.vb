@@ -3,9 +3,7 @@ Public Class Statistics
     Inherits ProgramTest
 
     Private Function Figures(ByVal script As String) As String()
-        Dim main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
+        Dim main = MainWindow()
         main.Text5.Text = "2"
         main.RichTextBox1.Text = script
         main.Stats.PerformClick()

@@ -4,13 +4,7 @@
 Public Class WritingJobs
     Inherits ProgramTest
 
-    Private main As Jfilm30.Form1
-
-    Private Sub Start()
-        main = Forms.Form1
-        main.Show()
-        Application.DoEvents()
-    End Sub
+    Private ReadOnly main As Jfilm30.Form1 = MainWindow()
 
     ' A key goes down in the focused control, and comes up in whichever has the focus then.
     Private Sub Key(ByVal c As Control, ByVal ch As Char, ByVal k As Keys)
@@ -33,7 +27,6 @@ Public Class WritingJobs
 
     <Fact>
     Public Sub J20_HeadingCueAndDialogueFromTheCombosWithTheLineCounter()
-        Start()
         Dim r = main.RichTextBox1
         main.combo3.Items.Add("CASA")
         main.Combo2.Items.Add("ANNA") : main.List2.Items.Add("rosso") ' as Form2 sets a character's colour
@@ -57,7 +50,6 @@ Public Class WritingJobs
 
     <Fact>
     Public Sub J20_RestaSulDialogoGoesBackToTheCharactersAfterEachLine()
-        Start()
         main.Combo2.Items.Add("ANNA") : main.List2.Items.Add("blu")
         main.restasudialogo.PerformClick()
         Assert.True(CType(main.Toolbar2.Items(15), ToolStripButton).Checked)
@@ -72,7 +64,6 @@ Public Class WritingJobs
 
     <Fact>
     Public Sub J19_ElementKeysOfTheThreeFormats()
-        Start()
         Dim r = main.RichTextBox1
         r.SelectedText = "TAGLIO SU:"
         main.tra.PerformClick() ' F6
@@ -97,7 +88,6 @@ Public Class WritingJobs
 
     <Fact>
     Public Sub J21_InsertedCharactersAndPlacesCanBeWritten()
-        Start()
         Dialogs.Answering(Sub() main.mnu301.PerformClick(), Dialogs.Enter("anna"))
         Dialogs.Answering(Sub() main.Toolbar2.Items(12).PerformClick(), Dialogs.Enter("marco"))
         Dialogs.Answering(Sub() main.mnu303.PerformClick(), Dialogs.Enter("casa"))
