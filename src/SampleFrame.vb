@@ -24,17 +24,16 @@ Friend Class SampleFrame
 		Dim pagina As System.Drawing.Printing.PageSettings = PrintDocument1.DefaultPageSettings
 		Dim area As New SizeF(pagina.Bounds.Width - pagina.Margins.Left - pagina.Margins.Right, pagina.Bounds.Height - pagina.Margins.Top - pagina.Margins.Bottom)
 		Dim testo As String = Form1.RichTextBox1.Text
-		Dim caratteri, righe As Integer
+		Dim inizio, caratteri, righe As Integer
 		inizi.Clear()
-		stampato = 0
 		Using foglio As New Bitmap(1, 1), g As Graphics = Graphics.FromImage(foglio)
 			g.PageUnit = GraphicsUnit.Inch
 			g.PageScale = 0.01!
 			Do
-				inizi.Add(stampato)
-				g.MeasureString(Mid(testo, stampato + 1), Form1.RichTextBox1.Font, area, StringFormat.GenericTypographic, caratteri, righe)
-				stampato = stampato + caratteri
-			Loop While stampato < Len(testo) And caratteri > 0
+				inizi.Add(inizio)
+				g.MeasureString(Mid(testo, inizio + 1), Form1.RichTextBox1.Font, area, StringFormat.GenericTypographic, caratteri, righe)
+				inizio = inizio + caratteri
+			Loop While inizio < Len(testo) And caratteri > 0
 		End Using
 		stampato = 0
 	End Sub
