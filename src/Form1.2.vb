@@ -13,7 +13,7 @@ Partial Friend Class Form1
         i.Checked = False
 
         ' Annullare italico, grassetto e sottolineato
-        RichTextBox1.Font = VB6.FontChangeBold(RichTextBox1.SelectionFont, False)
+        RichTextBox1.SelectionFont = VB6.FontChangeBold(RichTextBox1.SelectionFont, False)
         RichTextBox1.SelectionFont = VB6.FontChangeUnderline(RichTextBox1.SelectionFont, False)
         RichTextBox1.SelectionFont = VB6.FontChangeItalic(RichTextBox1.SelectionFont, False)
 
@@ -21,6 +21,7 @@ Partial Friend Class Form1
             risposta = MsgBox("Vuoi salvare prima di uscire? " & CommonDialog1Open.FileName, MsgBoxStyle.YesNoCancel, "")
             If risposta = vbYes Then
                 mnu102_Click(mnu102, New System.EventArgs())
+                If Not salvato Then GoTo comeform
 
                 Form2.List2.Items.Clear()
                 Form2.List3.Items.Clear()
@@ -118,6 +119,9 @@ Partial Friend Class Form1
 
         Form5.Close()
 comeform:
+        ' The format checks cleared above follow the format the script is in.
+        f.Checked = StatusBar2.Items.Item(3).Text = "Francese"
+        i.Checked = StatusBar2.Items.Item(3).Text = "Italiano"
     End Sub
     Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 

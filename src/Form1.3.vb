@@ -206,9 +206,8 @@ L0:
 		' Il tipo di stile e forma a italiano.
 		On Error GoTo L0
 
-		' The whole box font is rebuilt from the selection font without bold, but underline and
-		' italic are removed only from the selection.
-		RichTextBox1.Font = VB6.FontChangeBold(RichTextBox1.SelectionFont, False)
+		' Bold, underline and italic are removed from the selection.
+		RichTextBox1.SelectionFont = VB6.FontChangeBold(RichTextBox1.SelectionFont, False)
 		RichTextBox1.SelectionFont = VB6.FontChangeUnderline(RichTextBox1.SelectionFont, False)
 		RichTextBox1.SelectionFont = VB6.FontChangeItalic(RichTextBox1.SelectionFont, False)
 
@@ -221,6 +220,7 @@ L0:
             Ca = MsgBox("Vuoi salvare prima di uscire? " & CommonDialog1Open.FileName, MsgBoxStyle.YesNoCancel, "")
 			If Ca = MsgBoxResult.Yes Then
                 Call mnu102_Click(mnu102, New System.EventArgs())
+                If Not salvato Then Exit Sub
                 Form2.List2.Items.Clear()
                 Form2.List3.Items.Clear()
                 RichTextBox1.Text = ""

@@ -24,17 +24,14 @@ Partial Friend Class Form1
 			End If
 		End If
 
-		List1.Items.Clear()
-
 		RichTextBox2.Text = ""
 
-		CommonDialog1Open.FileName = ""
-		CommonDialog1Save.FileName = ""
 		CommonDialog1Open.ShowReadOnly = False
 		CommonDialog1Open.Filter = "Jfilm - sceneggiatura(*.jfi)|*.jfi"
 		CommonDialog1Save.Filter = "Jfilm - sceneggiatura(*.jfi)|*.jfi"
-		CommonDialog1Open.ShowDialog()
-		If CommonDialog1Open.FileName <> "" Then
+		' Cancel keeps the script's file name and characters.
+		If CommonDialog1Open.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+			List1.Items.Clear()
 			CommonDialog1Save.FileName = CommonDialog1Open.FileName
 			Combo2.Items.Clear()
 			List2.Items.Clear()
@@ -166,12 +163,17 @@ Error_mnu101_Click:
 		RichTextBox1.SelectionLength = 0
 	End Sub
 
+	' True once mnu102_Click has written the file; the callers that clear the script or end the
+	' program after saving go on only then.
+	Private salvato As Boolean
+
 	Sub mnu102_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnu102.Click
 
 		Dim c As Object
 		' This local i hides the menu item field i inside this method.
 		Dim i As Object
 
+		salvato = False
 		On Error GoTo NoListaPerso
 
 
@@ -202,11 +204,13 @@ Error_mnu101_Click:
 		RichTextBox1.SelectedText = StatusBar2.Items(3).Text & "¸"
 		CommonDialog1Open.Filter = "Jfilm - sceneggiatura(*.jfi)|*.jfi"
 		CommonDialog1Save.Filter = "Jfilm - sceneggiatura(*.jfi)|*.jfi"
-		CommonDialog1Save.ShowDialog()
+		' Cancel writes nothing; the handler below strips the trailer.
+		If CommonDialog1Save.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then GoTo NoListaPerso
 		CommonDialog1Open.FileName = CommonDialog1Save.FileName
 		' The trailer sits in the text only while saving; the next lines strip it again so the
 		' editor shows what it showed before.
 		RichTextBox1.SaveFile(CommonDialog1Open.FileName, System.Windows.Forms.RichTextBoxStreamType.RichText)
+		salvato = True
 		foundpos = RichTextBox1.Find("Listaperso", 0, System.Windows.Forms.RichTextBoxFinds.None) - 1
 		lStart = CSng(RichTextBox1.Find("¸", System.Windows.Forms.RichTextBoxFinds.None))
 		RichTextBox1.SelectionStart = foundpos
@@ -215,8 +219,8 @@ Error_mnu101_Click:
 
 		Exit Sub
 
-' Any failure after the trailer was appended lands here and strips it, so the editor text is not
-' left carrying the lists.
+' Any failure after the trailer was appended, or a cancelled dialog, lands here and strips it, so
+' the editor text is not left carrying the lists.
 NoListaPerso:
 
 		Dim lstart2 As Single
@@ -231,9 +235,9 @@ NoListaPerso:
 
 	Sub mnu106_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnu106.Click
 		Dim c As Object
-		On Error GoTo Fine
-
-		' The screen setting is written first because End stops the program at once.
+		' The screen setting is written first because End stops the program at once. A setting
+		' that cannot be written does not keep the program from ending.
+		On Error Resume Next
 		If bestfit.Checked = True Then
 			RichTextBox2.Text = "Standardsetscreen"
 			RichTextBox2.SaveFile("c:\setjf", System.Windows.Forms.RichTextBoxStreamType.RichText)
@@ -241,12 +245,14 @@ NoListaPerso:
 			RichTextBox2.Text = "Tuttoschermosetscreen"
 			RichTextBox2.SaveFile("c:\setjf", System.Windows.Forms.RichTextBoxStreamType.RichText)
 		End If
+		On Error GoTo Fine
 
 		If StatusBar2.Items(4).Text = "Jfilm 3" Then
 			If RichTextBox1.Text <> "" Then
 				c = MsgBox("Stai uscendo dal programma, vuoi salvare prima di uscire? " & CommonDialog1Open.FileName, MsgBoxStyle.YesNoCancel, "")
 				If c = 6 Then
 					mnu102_Click(mnu102, New System.EventArgs())
+					If Not salvato Then Exit Sub
 					Form2.List2.Items.Clear()
 					Form2.List3.Items.Clear()
 					End

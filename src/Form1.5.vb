@@ -63,7 +63,7 @@ Partial Friend Class Form1
 		RichTextBox3.Left = RichTextBox1.Left
 		Combo5.Left = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(Combo2.Left) + VB6.PixelsToTwipsX(Combo2.Width) + 114)
 		Label5.Left = Combo5.Left
-		Form5.Left = VB6.TwipsToPixelsX((VB6.PixelsToTwipsX(RichTextBox1.Left) / 2) - 780 - Form6.Width)
+		Form5.Left = VB6.TwipsToPixelsX((VB6.PixelsToTwipsX(RichTextBox1.Left) / 2) - 780 - VB6.PixelsToTwipsX(Form6.Width))
 PROC_EXIT:
 		Exit Sub
 PROC_ERR:

@@ -88,7 +88,8 @@ errore:
         Select Case newbutt.Owner.Items.IndexOf(newbutt)
             Case 33
                 ' The screen mode is written to c:\setjf as RTF on every quit, before any save
-                ' prompt.
+                ' prompt; a mode that cannot be written does not keep the program from ending.
+                On Error Resume Next
                 If bestfit.Checked = True Then
                     RichTextBox2.Text = "Standardsetscreen"
                     RichTextBox2.SaveFile("c:\setjf", RichTextBoxStreamType.RichText)
@@ -96,6 +97,7 @@ errore:
                     RichTextBox2.Text = "Tuttoschermosetscreen"
                     RichTextBox2.SaveFile("c:\setjf", RichTextBoxStreamType.RichText)
                 End If
+                On Error GoTo errore
                 ' The save prompt appears only while status panel 4 reads "Jfilm 3". With any
                 ' other text the program ends at once without asking.
                 If StatusBar2.Items(4).Text = "Jfilm 3" Then
@@ -103,6 +105,7 @@ errore:
                         rispo = MsgBox("Stai uscendo dal programma, vuoi salvare prima di uscire? " & CommonDialog1Open.FileName, MsgBoxStyle.YesNoCancel + MsgBoxStyle.ApplicationModal, "")
                         If rispo = MsgBoxResult.Yes Then
                             mnu102_Click(mnu102, New System.EventArgs()) ' salva file
+                            If Not salvato Then Exit Sub
                             Form2.List2.Items.Clear()
                             Form2.List3.Items.Clear()
                             End
@@ -131,18 +134,16 @@ errore:
                         End If
                     End If
                 End If
-                List1.Items.Clear()
                 Form2.List2.Items.Clear()
                 Form2.List3.Items.Clear()
                 Form5.Close()
                 RichTextBox2.Text = ""
-                CommonDialog1Open.FileName = ""
-                CommonDialog1Save.FileName = ""
                 CommonDialog1Open.ShowReadOnly = False
                 CommonDialog1Open.Filter = "Jfilm - sceneggiatura(*.jfi)|*.jfi"
                 CommonDialog1Save.Filter = "Jfilm - sceneggiatura(*.jfi)|*.jfi"
-                CommonDialog1Open.ShowDialog()
-                If CommonDialog1Open.FileName <> "" Then
+                ' Cancel keeps the script's file name and characters.
+                If CommonDialog1Open.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                    List1.Items.Clear()
                     CommonDialog1Save.FileName = CommonDialog1Open.FileName
                     RichTextBox1.LoadFile(CommonDialog1Open.FileName)
                     Me.Text = "Jfilm - sceneggiatura " & CommonDialog1Open.FileName
@@ -290,7 +291,8 @@ errore:
                 RichTextBox1.SelectedText = StatusBar2.Items(3).Text & "¸"
                 CommonDialog1Open.Filter = "Jfilm - sceneggiatura(*.jfi)|*.jfi"
                 CommonDialog1Save.Filter = "Jfilm - sceneggiatura(*.jfi)|*.jfi"
-                CommonDialog1Save.ShowDialog()
+                ' Cancel writes nothing; errore strips the trailer.
+                If CommonDialog1Save.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then GoTo errore
                 CommonDialog1Open.FileName = CommonDialog1Save.FileName
                 RichTextBox1.SaveFile(CommonDialog1Open.FileName, RichTextBoxStreamType.RichText)
                 Dim s1 As Single
@@ -418,7 +420,7 @@ errore:
 
         Exit Sub
 errore:
-        ' Any failure in a toolbar command ends up here. If a trailer was already appended or
+        ' Any failure in a toolbar command, and a cancelled save, ends up here. If a trailer was already appended or
         ' loaded, it is removed so it does not stay in the editor text.
         ' Trailers written by the save begin with a line feed, which is removed with them; the
         ' -2 that is left when nothing is found skips the removal.

@@ -18,7 +18,7 @@ Partial Friend Class Form1
         If sinistra.Checked Then
             If ToolStripComboBox1.Text = "90%" Then
                 RichTextBox1.ZoomFactor = 0.9
-                RichTextBox1.RightMargin = 480
+                RichTextBox1.RightMargin = 540
                 Image1.Visible = False
             End If
             If ToolStripComboBox1.Text = "100%" Then

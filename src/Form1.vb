@@ -9,9 +9,8 @@ Partial Friend Class Form1
 		' Any failure jumps to the end of the handler with no message. Steps already run stay
 		' applied, and the rest are skipped.
 		On Error GoTo ErrorHandler
-		' This resets the font of the whole control, built from the selection font, while the next
-		' two lines change only the selection.
-		RichTextBox1.Font = VB6.FontChangeBold(RichTextBox1.SelectionFont, False)
+		' Bold, underline and italic are removed from the selection.
+		RichTextBox1.SelectionFont = VB6.FontChangeBold(RichTextBox1.SelectionFont, False)
 		RichTextBox1.SelectionFont = VB6.FontChangeUnderline(RichTextBox1.SelectionFont, False)
 		RichTextBox1.SelectionFont = VB6.FontChangeItalic(RichTextBox1.SelectionFont, False)
 		Dim msg As String
@@ -25,6 +24,7 @@ Partial Friend Class Form1
 				' The script is saved before anything is cleared. Cancel leaves everything as it
 				' was.
 				Call mnu102_Click(mnu102, New System.EventArgs())
+				If Not salvato Then Exit Sub
 				Form2.List2.Items.Clear()
 				Form2.List3.Items.Clear()
 				RichTextBox1.Text = ""
@@ -404,14 +404,14 @@ ErrorHandler:
 		CommonDialog1Save.FileName = ""
 		CommonDialog1Open.Filter = "Rich Text Format (*.rtf)|*.rtf"
 		CommonDialog1Save.Filter = "Rich Text Format (*.rtf)|*.rtf"
-		' If the dialog is cancelled, SaveFile gets an empty name and fails into the handler, so
-		' nothing is written.
-		CommonDialog1Save.ShowDialog()
+		' If the dialog is cancelled, nothing is written; a file that cannot be written is said.
+		If CommonDialog1Save.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
 		CommonDialog1Open.FileName = CommonDialog1Save.FileName
 		' With no stream type given, SaveFile writes RTF.
 		RichTextBox1.SaveFile(CommonDialog1Open.FileName)
-		
+		Exit Sub
 ErrorHandler: 
+		MsgBox(Err.Description)
 	End Sub
 	
 	

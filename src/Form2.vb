@@ -303,7 +303,8 @@ lbl:
 		RichTextBox2.SelectedText = vbLf & "margini1" & "Þ" & Text1.Text & "Þ" & Text2.Text & "Þ" & Text3.Text & "Þ" & Text4.Text & "Þ" & Text5.Text & "Þ" & Text6.Text & "Þ" & Text7.Text & "Þ" & Text8.Text & "Þ" & Text15.Text & "Þ" & Text16.Text & "Þ" & Text11.Text & "Þ" & Text12.Text & "Þ" & Text9.Text & "Þ" & Text10.Text & "Þ" & Text13.Text & "Þ" & Text14.Text & "Þ"
 		Form1.CommonDialog1Open.Filter = "Jfilm-margini|*.rtf"
 		Form1.CommonDialog1Save.Filter = "Jfilm-margini|*.rtf"
-		Form1.CommonDialog1Save.ShowDialog()
+		' Cancel writes nothing, as the dialog may still hold the name of the script.
+		If Form1.CommonDialog1Save.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
 		' This copies the chosen name into the open dialog so a later load starts from the file
 		' just saved.
 		Form1.CommonDialog1Open.FileName = Form1.CommonDialog1Save.FileName
@@ -318,9 +319,6 @@ lbl:
 		
 		
 		Label16.Text = "Scegli il formato dell'intestazione della scena da te utilizzato nella sceneggiatura." & vbCr & "     Nella maggior parte dei casi si scrive il luogo (INT. o EST.), poi trattino (-), poi l'indicazione dell'ambiente, ancora trattino e quindi l'indicazione di tempo (GIORNO o NOTTE).   Alcuni seguono un'altro formato che omette il trattino dopo INT/EST (come nel secondo caso), oppure inserendo prima l'ambiente, poi il trattino, e poi luogo e tempo (terzo caso)." & vbCr & "     Attenzione. Per un buon funzionamento della finestra scene è importante scegliere qui il formato che si adotta e scrivere correttamente, con i giusti spazi e trattini, l'intestazione delle scene."
-		' Str puts a leading space before positive numbers, so 50 shows as " 50".
-		Label19.Text = Str(slider1.Value)
-		
 		RichTextBox2.Visible = False
 		Button2.Enabled = False
 		RichTextBox1.Enabled = False
@@ -350,6 +348,8 @@ lbl:
 		Picture5.Visible = False
 		Picture6.Visible = False
 		slider1.Value = CInt(Form1.Text5.Text)
+		' Str puts a leading space before positive numbers, so 50 shows as " 50".
+		Label19.Text = Str(slider1.Value)
 		Frame3.Visible = True
 		Frame8.Visible = False
 		Frame1.Visible = False
@@ -415,8 +415,9 @@ lbl:
 		Button1.Enabled = False
 		List2.Items.Clear()
 		List3.Items.Clear()
-		' The selected-row index is reset because List2 is refilled from scratch.
-		s = 0
+		' The selected-row index is reset because List2 is refilled from scratch with no row
+		' selected.
+		s = -1
 		t = 0
 		o = 0
 		k = 0
@@ -814,10 +815,9 @@ lbl:
 	
 	Private Sub Command4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command4.Click
 		On Error GoTo lbl
-		Form1.commonDialog1font.ShowDialog()
-		' The font is applied to Form1's editor immediately, not on OK, so Cancel does not undo
-		' it.
-		Form1.RichTextBox1.Font = Form1.commonDialog1font.Font
+		' The font picked is applied to Form1's editor immediately, not on OK, so the settings'
+		' Cancel does not undo it; the font dialog's Cancel keeps the editor's font.
+		If Form1.commonDialog1font.ShowDialog() = System.Windows.Forms.DialogResult.OK Then Form1.RichTextBox1.Font = Form1.commonDialog1font.Font
 lbl: 
 	End Sub
 	

@@ -321,9 +321,11 @@ err_Cancella_numerazione:
 
         Trovato = 1
 
-        ' Counts whole-word dashes up to the last one before the chosen heading. Each pass resumes
-        ' 2 past the dash.
-        While (mylastreturnpunto < nexcalcnext - 1)
+        ' Counts whole-word dashes up to the first one of the chosen heading, which in layout 4 is
+        ' its only one. Each pass resumes 2 past the dash.
+        Dim numeroeffettivo As Integer = nexcalcnext - 1
+        If CDbl(Form1.sopra.Text) = 4 Then numeroeffettivo = nexcalcnext
+        While (mylastreturnpunto < numeroeffettivo)
             'dall'ultimo return che sia -, righe -1 per cambiare scena, righe -2 per tenere conto della ripetizione
             Trovato = Form1.RichTextBox1.Find(mystringtofind, incremento, RichTextBoxFinds.WholeWord)
             incremento = Trovato + 2
@@ -333,8 +335,9 @@ err_Cancella_numerazione:
         End While
 
         ' Example: if the last dash found was at 100, incremento is 102 and the selection starts
-        ' at 95.
+        ' at 95. In layout 4 the place stands before the dash, so the heading's line start is taken.
         inizio2 = incremento - 7
+        If CDbl(Form1.sopra.Text) = 4 Then inizio2 = Form1.RichTextBox1.Find(Chr(10), 0, Trovato, RichTextBoxFinds.Reverse) + 1
 
         'inizio corpo2
         mylastreturnpunto = 0
@@ -352,8 +355,15 @@ err_Cancella_numerazione:
         Dim Cardine As Integer
         Cardine = List1.SelectedIndex
         Form1.RichTextBox1.SelectionStart = inizio2
-        ' The end stops 7 short of the position after the last dash counted.
-        Form1.RichTextBox1.SelectionLength = incremento - inizio2 - 7
+        ' The end stops 7 short of the position after the last dash counted, in layout 4 at the
+        ' line end before the next heading; the last scene runs to the end of the text.
+        If Trovato = -1 Then
+            Form1.RichTextBox1.SelectionLength = Len(Form1.RichTextBox1.Text) - inizio2
+        ElseIf CDbl(Form1.sopra.Text) = 4 Then
+            Form1.RichTextBox1.SelectionLength = Form1.RichTextBox1.Find(Chr(10), 0, Trovato, RichTextBoxFinds.Reverse) - inizio2
+        Else
+            Form1.RichTextBox1.SelectionLength = incremento - inizio2 - 7
+        End If
 
         Form1.RichTextBox1.Focus()
 

@@ -105,6 +105,9 @@ Public Class EditingJobs
         Assert.Equal(0.9F, r.ZoomFactor)
         main.normale.PerformClick()
         Assert.InRange(r.Left, (main.Width - r.Width) \ 2 - 1, (main.Width - r.Width) \ 2 + 1) ' centred
+        ' The scenes window stands 780 twips (52 pixels) and the shortcuts window's width left of
+        ' half the page's left edge.
+        Assert.InRange(Forms.Form5.Left, r.Left \ 2 - 52 - Forms.Form6.Width - 1, r.Left \ 2 - 52 - Forms.Form6.Width + 1)
         Assert.True(main.RichTextBox4.Visible)
         zoom.SelectedItem = "130%" ' presets only apply in Tutto schermo
         Assert.Equal(0.9F, r.ZoomFactor)

@@ -45,6 +45,30 @@ Public Class FileJobs
         Assert.Equal("5", main.sopra.Text)
         Assert.Equal("Americano", main.StatusBar2.Items(3).Text)
         Assert.True(main.a.Checked)
+        ' A cancelled open, from the menu or the toolbar, keeps the characters and the file name.
+        Dialogs.Answering(Sub() main.mnu101.PerformClick(), Dialogs.Click("No"), Dialogs.Click("Cancel"))
+        Dialogs.Answering(Sub() main.Toolbar2.Items(1).PerformClick(), Dialogs.Click("No"), Dialogs.Click("Cancel"))
+        Assert.Equal({"ANNA", "MARCO"}, main.List1.Items.Cast(Of String))
+        Assert.Equal(FileIn("a.jfi"), main.CommonDialog1Open.FileName)
+    End Sub
+
+    ' A save cancelled in its dialog, after a file was saved, writes nothing; the script stays, and
+    ' New and Esci, whose Yes saves first, go no further.
+    <Fact>
+    Public Sub J4_CancelledSaveWritesNothingAndKeepsTheScript()
+        Licensed()
+        main.RichTextBox1.Text = Script
+        Dialogs.Answering(Sub() main.mnu102.PerformClick(), Dialogs.PickFile(FileIn("a.jfi")))
+        Dim saved = File.ReadAllBytes(FileIn("a.jfi"))
+        main.RichTextBox1.Text = "altro"
+        Dialogs.Answering(Sub() main.mnu102.PerformClick(), Dialogs.Click("Cancel"))
+        Dialogs.Answering(Sub() main.Toolbar2.Items(2).PerformClick(), Dialogs.Click("Cancel"))
+        Dialogs.Answering(Sub() main.f.PerformClick(), Dialogs.Click("Yes"), Dialogs.Click("Cancel"))
+        Assert.True(main.a.Checked) : Assert.False(main.f.Checked)
+        Assert.Equal("altro", main.RichTextBox1.Text)
+        Dialogs.Answering(Sub() main.mnu106.PerformClick(), Dialogs.Click("Yes"), Dialogs.Click("Cancel"))
+        Assert.Equal("altro", main.RichTextBox1.Text)
+        Assert.Equal(saved, File.ReadAllBytes(FileIn("a.jfi")))
     End Sub
 
     <Fact>
@@ -91,6 +115,21 @@ Public Class FileJobs
         Assert.True({shortcuts.Label13, shortcuts.Label5(0), shortcuts.Label5(1), shortcuts.Label5(3)}.All(Function(l) l.Visible))
         Assert.False({shortcuts.Label9, shortcuts.Label10, shortcuts.Label12, shortcuts.Label11(0), shortcuts.Label11(2), shortcuts.Label11(3),
                       shortcuts.Label7, shortcuts.Label8, shortcuts.Label14, shortcuts.Label15}.Any(Function(l) l.Visible))
+    End Sub
+
+    ' The format menus take bold, italic and underline off the selection alone.
+    <Fact>
+    Public Sub J2_FormatMenusClearTheFontFlagsOfTheSelectionOnly()
+        Dim r = main.RichTextBox1, plain = r.Font, big As New Font("Arial", 16, FontStyle.Bold Or FontStyle.Italic)
+        For Each menu In {main.a, main.f, main.i}
+            r.Text = "uno due"
+            r.Select(4, 3)
+            r.SelectionFont = big
+            menu.PerformClick()
+            Assert.Equal(New Font(big, FontStyle.Regular), r.SelectionFont)
+            r.Select(0, 3)
+            Assert.Equal(plain, r.SelectionFont)
+        Next
     End Sub
 
     <Fact>

@@ -51,6 +51,12 @@ Public Class PathsJobs
     End Sub
 
     <Fact>
+    Public Sub J9_EsciEndsTheProgramWhenTheLayoutCannotBeStored()
+        Directory.CreateDirectory(Path.Combine(Folder, "c:", "setjf"))
+        RunAndType("ctrl+q")
+    End Sub
+
+    <Fact>
     Public Sub J15_StandardLayoutIsRestoredAtTheNextStart()
         RunAndType("alt+v", "s", "ctrl+q") ' Visualizza > Standard, Esci
         Assert.Equal("Standardsetscreen", Setjf())

@@ -115,16 +115,19 @@ Public Class ScenesWindow
 
     ' >> opens the count panel for the chosen scene and << closes it. Mono's RichTextBox keeps no
     ' paragraph indents, so no line is told apart as a cue and the count stays empty here.
-    <Fact>
-    Public Sub CountButtonShowsThePanelForTheScene()
-        Dim headings = Script(3)
+    <Theory>
+    <InlineData(3, 1)>
+    <InlineData(4, 0)>
+    <InlineData(4, 2)>
+    Public Sub CountButtonShowsThePanelForTheScene(ByVal layout As Integer, ByVal scene As Integer)
+        Dim headings = Script(layout)
         main.mscene.PerformClick()
         Dim f5 = Forms.Form5
-        f5.List1.SelectedIndex = 1
+        f5.List1.SelectedIndex = scene
         f5.Command4.PerformClick()
         Assert.True(f5.Frame1.Visible)
         Assert.Equal("<<", f5.Command4.Text)
-        Assert.Equal(SceneText(headings, 1), main.RichTextBox1.SelectedText.TrimEnd(CChar(vbLf)))
+        Assert.Equal(SceneText(headings, scene), main.RichTextBox1.SelectedText.TrimEnd(CChar(vbLf)))
         f5.Command4.PerformClick()
         Assert.False(f5.Frame1.Visible)
         Assert.Equal(">>", f5.Command4.Text)

@@ -96,6 +96,11 @@ Public Class SettingsDialog
         f.Button3.PerformClick()
         Assert.True(f.Visible)
         Assert.Equal("EST. - |INT. |EST. |INTERNO - |ESTERNO - | - Int.| - Est.|BOSCO", Items(m.Combo1))
+        ' In another category no row is selected, so nothing is removed.
+        f.List1.SelectedIndex = 2
+        Dim times = Items(f.List2)
+        f.Command3.PerformClick()
+        Assert.Equal(times, Items(f.List2))
 
         f.List1.SelectedIndex = 3
         Dialogs.Answering(Sub() f.Command5.PerformClick(), Dialogs.Enter("mario"))
@@ -159,5 +164,9 @@ Public Class SettingsDialog
         Assert.Equal(Defaults, Margins(f))
         Dialogs.Answering(Sub() f.Command7.PerformClick(), Dialogs.PickFile(second))
         Assert.Equal(String.Join(",", Enumerable.Range(1, 16).Select(Function(i) i * 5)), Margins(f))
+        ' A cancelled save leaves the file loaded last as it was.
+        Dim loaded = File.ReadAllBytes(second)
+        Dialogs.Answering(Sub() f.Command8.PerformClick(), Dialogs.Click("Cancel"))
+        Assert.Equal(loaded, File.ReadAllBytes(second))
     End Sub
 End Class
