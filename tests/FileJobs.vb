@@ -76,7 +76,7 @@ Public Class FileJobs
         Licensed()
         main.RichTextBox1.Text = "uno dì"
         main.sopra.Text = "4"
-        main.StatusBar2.Items(3).Text = "Italiano"
+        main.StatusBar2.Items(3).Text = "Americano"
         ' A cancelled save writes nothing and takes the whole trailer away again.
         Dialogs.Answering(Sub() main.Toolbar2.Items(2).PerformClick(), Dialogs.Click("Cancel"))
         Assert.Equal("uno dì", main.RichTextBox1.Text)
@@ -86,7 +86,7 @@ Public Class FileJobs
         Dialogs.Answering(Sub() main.Toolbar2.Items(1).PerformClick(), Dialogs.Click("No"), Dialogs.PickFile(FileIn("b.jfi")))
         Assert.Equal("uno dì", main.RichTextBox1.Text)
         Assert.Equal("4", main.sopra.Text)
-        Assert.Equal("Italiano", main.StatusBar2.Items(3).Text)
+        Assert.Equal("Americano", main.StatusBar2.Items(3).Text)
     End Sub
 
     <Fact>
