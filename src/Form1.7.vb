@@ -420,8 +420,8 @@ errore:
 
         Exit Sub
 errore:
-        ' Any failure in a toolbar command, and a cancelled save, ends up here. If a trailer was already appended or
-        ' loaded, it is removed so it does not stay in the editor text.
+        ' Any failure in a toolbar command, and a cancelled save, ends up here. If a trailer was
+        ' already appended or loaded, it is removed so it does not stay in the editor text.
         ' Trailers written by the save begin with a line feed, which is removed with them; the
         ' -2 that is left when nothing is found skips the removal.
         foundpos = RichTextBox1.Find("Listaperso", 0, RichTextBoxFinds.None) - 1
