@@ -22,10 +22,14 @@ Public MustInherit Class ProgramTest
 
     ' Form1 as the program makes it (My.Forms), shown so that Form1_Load runs.
     Friend Function MainWindow() As Jfilm30.Form1
-        Dim main = Forms.Form1
-        main.Show()
+        Return Shown(Forms.Form1)
+    End Function
+
+    ' A form shown without a modal loop, once its Load has run.
+    Friend Shared Function Shown(Of T As Form)(ByVal f As T) As T
+        f.Show()
         Application.DoEvents()
-        Return main
+        Return f
     End Function
 
     ' Raises a control's own event (key or mouse), as the control does when the user acts on it.

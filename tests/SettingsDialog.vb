@@ -17,10 +17,7 @@ Public Class SettingsDialog
 
     ' Form2 shown without its modal loop, so that the dialogs it opens can be answered.
     Private Function Settings() As Jfilm30.Form2
-        Dim f = Forms.Form2
-        f.Show()
-        Application.DoEvents()
-        Return f
+        Return Shown(Forms.Form2)
     End Function
 
     Private Function Items(ByVal list As Object) As String
