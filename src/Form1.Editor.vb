@@ -39,7 +39,7 @@ Partial Friend Class Form1
         ' order of the two blocks decides which indent is kept.
         If StatusBar2.Items.Item(3).Text = "Italiano" Then
             With RichTextBox1
-                RichTextBox1.SelectionAlignment = 0
+                RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
                 ' Italian speech column: left indent of (azitatxt1 + 4) * 57.4 twips. With
                 ' azitatxt1 = 80 that is 84 * 57.4 = 4821.6 twips.
                 .SelectionIndent = TwipsToPixelsX((Val(azitatxt1.Text) + 4) * 57.4)
@@ -60,8 +60,8 @@ Partial Friend Class Form1
             RichTextBox1.SelectedText = vbLf
             If StatusBar2.Items.Item(3).Text = "Italiano" Then
                 With RichTextBox1
-                    RichTextBox1.SelectionIndent = TwipsToPixelsX(Val(CStr(0)) * 57.4)
-                    RichTextBox1.SelectionAlignment = 0
+                    RichTextBox1.SelectionIndent = TwipsToPixelsX(0)
+                    RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
                     ' Italian action column ends where speech begins. With azitatxt1 = 80 the
                     ' right indent is 74 * 57.4 = 4247.6 twips.
                     RichTextBox1.SelectionRightIndent = TwipsToPixelsX((154 - Val(azitatxt1.Text)) * 57.4)
@@ -89,12 +89,12 @@ Partial Friend Class Form1
         If Not Key = 13 And var = 3 Then
             If StatusBar2.Items.Item(3).Text = "Americano" Then
                 RichTextBox1.SelectionIndent = TwipsToPixelsX(Val(Text1.Text) * 57.4)
-                RichTextBox1.SelectionAlignment = 0
+                RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
                 RichTextBox1.SelectionRightIndent = TwipsToPixelsX(Val(Text2.Text) * 57.4)
             End If
             If StatusBar2.Items.Item(3).Text = "Francese" Then
                 RichTextBox1.SelectionIndent = TwipsToPixelsX(Val(Text11.Text) * 57.4)
-                RichTextBox1.SelectionAlignment = 0
+                RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
                 RichTextBox1.SelectionRightIndent = TwipsToPixelsX(Val(Text12.Text) * 57.4)
             End If
             RichTextBox1.SelectedText = Combo1.Text
@@ -108,7 +108,7 @@ Partial Friend Class Form1
 
         If Not Key = 13 And conta = 1 Then
             conta = 2
-            RichTextBox1.SelectionAlignment = 0
+            RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
 
         End If
 
@@ -131,13 +131,13 @@ Partial Friend Class Form1
 
 
             If StatusBar2.Items.Item(3).Text = "Americano" Then
-                RichTextBox1.SelectionAlignment = 0
+                RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
                 RichTextBox1.SelectionIndent = TwipsToPixelsX(Val(Text3.Text) * 57.4)
                 RichTextBox1.SelectionRightIndent = TwipsToPixelsX(Val(Text17.Text) * 57.4)
             End If
             If StatusBar2.Items.Item(3).Text = "Francese" Then
                 With RichTextBox1
-                    RichTextBox1.SelectionAlignment = 0
+                    RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
                     .SelectionIndent = TwipsToPixelsX(Val(Text9.Text) * 57.4)
                     .SelectionRightIndent = TwipsToPixelsX(Val(Text10.Text) * 57.4)
                 End With
@@ -146,7 +146,7 @@ Partial Friend Class Form1
             ' Colour goes back to automatic after inserting, so text typed afterwards is not
             ' coloured.
             RichTextBox1.SelectionColor = System.Drawing.ColorTranslator.FromOle(&H80000007) 'automatico
-            RichTextBox1.SelectionAlignment = 0
+            RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
             ' This must stay before the GoTo 90 jumps below, or the rerun from label 1 would enter
             ' this block again.
             vardue = 1 ' facendo così fà anche accapo
@@ -164,7 +164,7 @@ Partial Friend Class Form1
             End If
             If StatusBar2.Items.Item(3).Text = "Italiano" Then
                 With RichTextBox1
-                    RichTextBox1.SelectionAlignment = 0
+                    RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
                     .SelectionIndent = TwipsToPixelsX((Val(azitatxt1.Text) + 4) * 57.4)
                     .SelectionRightIndent = TwipsToPixelsX(0)
                 End With
@@ -187,8 +187,8 @@ Partial Friend Class Form1
             End If
             If StatusBar2.Items.Item(3).Text = "Italiano" Then
                 With RichTextBox1
-                    RichTextBox1.SelectionIndent = TwipsToPixelsX(Val(CStr(0)) * 57.4)
-                    RichTextBox1.SelectionAlignment = 0
+                    RichTextBox1.SelectionIndent = TwipsToPixelsX(0)
+                    RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
                     RichTextBox1.SelectionRightIndent = TwipsToPixelsX((154 - Val(azitatxt1.Text)) * 57.4)
                 End With
             End If
@@ -315,19 +315,18 @@ label1:
         Else
             CType(Toolbar2.Items.Item(24), System.Windows.Forms.ToolStripButton).Checked = True
         End If
-        ' HorizontalAlignment values: 0 left (button 19), 2 centre (button 20), 1 right (button
-        ' 21).
-        If RichTextBox1.SelectionAlignment = 0 Then
+        ' Buttons 19, 20 and 21 show left, centre and right alignment.
+        If RichTextBox1.SelectionAlignment = HorizontalAlignment.Left Then
             CType(Toolbar2.Items.Item(19), System.Windows.Forms.ToolStripButton).Checked = True
         Else
             CType(Toolbar2.Items.Item(19), System.Windows.Forms.ToolStripButton).Checked = False
         End If
-        If RichTextBox1.SelectionAlignment = 2 Then
+        If RichTextBox1.SelectionAlignment = HorizontalAlignment.Center Then
             CType(Toolbar2.Items.Item(20), System.Windows.Forms.ToolStripButton).Checked = True
         Else
             CType(Toolbar2.Items.Item(20), System.Windows.Forms.ToolStripButton).Checked = False
         End If
-        If RichTextBox1.SelectionAlignment = 1 Then
+        If RichTextBox1.SelectionAlignment = HorizontalAlignment.Right Then
             CType(Toolbar2.Items.Item(21), System.Windows.Forms.ToolStripButton).Checked = True
         Else
             CType(Toolbar2.Items.Item(21), System.Windows.Forms.ToolStripButton).Checked = False
@@ -392,7 +391,7 @@ label1:
         normale.Checked = False
         bestfit.Checked = False
         ToolStripComboBox1.SelectedIndex = 0
-        CType(ToolStripComboBox1, System.Windows.Forms.ToolStripControlHost).Enabled = True
+        ToolStripComboBox1.Enabled = True
 label1:
     End Sub
     Public Sub Stats_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Stats.Click

@@ -14,9 +14,8 @@ Partial Friend Class Form1
 		If StatusBar2.Items(4).Text = "Jfilm 3" Then
 			salvauto.Enabled = True
 			If RichTextBox1.Text <> "" Then
-				' Style 4 is Yes/No and 6 is Yes; the current document is saved before another one
-				' is opened.
-				If MsgBox("Vuoi salvare prima di chiudere il documento? " & CommonDialog1Open.FileName, 4, "") = 6 Then
+				' The current document is saved before another one is opened.
+				If MsgBox("Vuoi salvare prima di chiudere il documento? " & CommonDialog1Open.FileName, MsgBoxStyle.YesNo, "") = MsgBoxResult.Yes Then
 					mnu102_Click(mnu102, New System.EventArgs())
 					Form2.List2.Items.Clear()
 					Form2.List3.Items.Clear()
@@ -212,9 +211,9 @@ Error_mnu101_Click:
 		RichTextBox1.SaveFile(CommonDialog1Open.FileName, System.Windows.Forms.RichTextBoxStreamType.RichText)
 		salvato = True
 		foundpos = RichTextBox1.Find("Listaperso", 0, System.Windows.Forms.RichTextBoxFinds.None) - 1
-		lStart = CSng(RichTextBox1.Find("¸", System.Windows.Forms.RichTextBoxFinds.None))
+		lStart = RichTextBox1.Find("¸", System.Windows.Forms.RichTextBoxFinds.None)
 		RichTextBox1.SelectionStart = foundpos
-		RichTextBox1.SelectionLength = lStart - foundpos + CSng(1)
+		RichTextBox1.SelectionLength = lStart - foundpos + 1
 		RichTextBox1.SelectedText = ""
 
 		Exit Sub
@@ -225,10 +224,10 @@ NoListaPerso:
 
 		Dim lstart2 As Single
 		foundpos = RichTextBox1.Find("Listaperso", 0, System.Windows.Forms.RichTextBoxFinds.None) - 1
-		lstart2 = CSng(RichTextBox1.Find("¸", System.Windows.Forms.RichTextBoxFinds.None))
+		lstart2 = RichTextBox1.Find("¸", System.Windows.Forms.RichTextBoxFinds.None)
 		RichTextBox1.SelectionStart = foundpos
 
-		RichTextBox1.SelectionLength = lstart2 - foundpos + CSng(1)
+		RichTextBox1.SelectionLength = lstart2 - foundpos + 1
 		RichTextBox1.SelectedText = ""
 
 	End Sub

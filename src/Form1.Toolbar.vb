@@ -116,9 +116,9 @@ errore:
                 Else
                     End
                 End If
-                ' Only No (7) reaches this End. Cancel leaves the Select and the program keeps
+                ' Only No reaches this End. Cancel leaves the Select and the program keeps
                 ' running.
-                If rispo = 7 Then
+                If rispo = MsgBoxResult.No Then
                     End
                 End If
             Case 0
