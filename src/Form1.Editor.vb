@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
 Imports Microsoft.VisualBasic.Compatibility.VB6
 Partial Friend Class Form1
 	Inherits System.Windows.Forms.Form

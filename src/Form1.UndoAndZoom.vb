@@ -1,10 +1,3 @@
-Imports Microsoft.VisualBasic.Compatibility.VB6
-Imports System.IO.Ports
-Imports System.Drawing.Printing
-Imports System.Drawing.Text
-Imports Microsoft.VisualBasic.Compatibility
-
-
 Partial Friend Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports VB = Microsoft.VisualBasic
 Imports Microsoft.VisualBasic.Compatibility.VB6.Support
 ''' <summary>
 ''' Settings dialog over Form1. Load copies Form1's lists, margins, line count and heading format
