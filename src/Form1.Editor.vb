@@ -336,7 +336,7 @@ label1:
 
     End Sub
     
-    Public Sub salavanote_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles salavanote.Click
+    Public Sub salvanote_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles salvanote.Click
         On Error GoTo label1
         CommonDialog1Open.FileName = ""
         CommonDialog1Save.FileName = ""

@@ -176,7 +176,7 @@ Partial Friend Class Form1
 		Me.numscene = New System.Windows.Forms.ToolStripMenuItem
 		Me.vvv = New System.Windows.Forms.ToolStripSeparator
 		Me.caricanote = New System.Windows.Forms.ToolStripMenuItem
-		Me.salavanote = New System.Windows.Forms.ToolStripMenuItem
+		Me.salvanote = New System.Windows.Forms.ToolStripMenuItem
 		Me.mnu400 = New System.Windows.Forms.ToolStripMenuItem
 		Me.mnu401 = New System.Windows.Forms.ToolStripMenuItem
 		Me.mnu402 = New System.Windows.Forms.ToolStripMenuItem
@@ -1655,7 +1655,7 @@ Partial Friend Class Form1
 		'
 		'mnustrumenti
 		'
-		Me.mnustrumenti.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu303, Me.mnu301, Me.v, Me.mnu607, Me.salvauto, Me.vv, Me.thesaurus, Me.Stats, Me.restasudialogo, Me.numscene, Me.vvv, Me.caricanote, Me.salavanote})
+		Me.mnustrumenti.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu303, Me.mnu301, Me.v, Me.mnu607, Me.salvauto, Me.vv, Me.thesaurus, Me.Stats, Me.restasudialogo, Me.numscene, Me.vvv, Me.caricanote, Me.salvanote})
 		Me.mnustrumenti.Name = "mnustrumenti"
 		Me.mnustrumenti.Size = New System.Drawing.Size(65, 20)
 		Me.mnustrumenti.Text = "&Strumenti"
@@ -1737,11 +1737,11 @@ Partial Friend Class Form1
 		Me.caricanote.Size = New System.Drawing.Size(283, 22)
 		Me.caricanote.Text = "&Carica appunti su block notes..."
 		'
-		'salavanote
+		'salvanote
 		'
-		Me.salavanote.Name = "salavanote"
-		Me.salavanote.Size = New System.Drawing.Size(283, 22)
-		Me.salavanote.Text = "&Salva appunti su block notes..."
+		Me.salvanote.Name = "salvanote"
+		Me.salvanote.Size = New System.Drawing.Size(283, 22)
+		Me.salvanote.Text = "&Salva appunti su block notes..."
 		'
 		'mnu400
 		'

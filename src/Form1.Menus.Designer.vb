@@ -33,7 +33,7 @@ Partial Class Form1
     Public WithEvents numscene As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents vvv As System.Windows.Forms.ToolStripSeparator
     Public WithEvents caricanote As System.Windows.Forms.ToolStripMenuItem
-    Public WithEvents salavanote As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents salvanote As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents mnustrumenti As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents mnu401 As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents mnu402 As System.Windows.Forms.ToolStripMenuItem

@@ -129,7 +129,7 @@ Public Class EditingJobs
         Dialogs.Answering(Sub() main.caricanote.PerformClick(), Dialogs.PickFile(load))
         Assert.Equal("appunto", notes.Text)
         notes.Text = "nuovo"
-        Dialogs.Answering(Sub() main.salavanote.PerformClick(), Dialogs.PickFile(save))
+        Dialogs.Answering(Sub() main.salvanote.PerformClick(), Dialogs.PickFile(save))
         Assert.Equal("nuovo", File.ReadAllText(save))
         main.bn.PerformClick()
         Assert.False(notes.Visible)
